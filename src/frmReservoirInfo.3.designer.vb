@@ -1,0 +1,4 @@
+Partial Class frmReservoirInfo
+    Inherits System.Windows.Forms.Form
+
+End Class
