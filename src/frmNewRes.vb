@@ -339,7 +339,7 @@ dovalidation:
         ' update database
         Me.TblBathyHpsoInterpTableAdapter.Update(Me.FY3DataDataSet.tblBathyHpsoInterp)
         btnAddBathy.Enabled = False
-        If btnAddClimate.Enabled = False And btnAddBathy.Enabled = False Then
+        If btnAddClimate.Enabled = False And btnAddBathy.Enabled = False And btnPUF.Enabled = False Then
             btncontinue.Enabled = True
         End If
 

@@ -629,7 +629,7 @@ Partial Class frmReservoirInfo
         '
         'chkHasGroundwater
         '
-        Me.chkHasGroundwater.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.TblMainReservoirTableBindingSource, "HasGroundWater", True))
+        Me.chkHasGroundwater.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.TblMainReservoirTableBindingSource, "HasGroundWater", True))
         Me.chkHasGroundwater.Location = New System.Drawing.Point(100, 256)
         Me.chkHasGroundwater.Name = "chkHasGroundwater"
         Me.chkHasGroundwater.Size = New System.Drawing.Size(29, 24)

@@ -14,6 +14,7 @@ Partial Public Class frmReservoirInfo
         TabControl1.TabPages(2).Show()
         TabControl1.TabPages(0).Show()
         TabControl1.TabPages(3).Show()
+        HideOtherTabPages()
 
         'check inputs: PUFs, releases, withdrawals, scaling factor
 

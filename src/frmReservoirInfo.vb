@@ -34,6 +34,7 @@ Partial Public Class frmReservoirInfo
         TabControl1.TabPages(2).Show()
         TabControl1.TabPages(0).Show()
         TabControl1.TabPages(3).Show()
+        HideOtherTabPages()
 
         'Enable Groundwater textboxes
         With chkHasGroundwater
@@ -123,6 +124,16 @@ Partial Public Class frmReservoirInfo
         number = txtDA.Text
         txtDA.Text = Format(number, "0.00")
 
+    End Sub
+
+    ''' <summary>
+    ''' Under Mono a tab page made visible with Show stays drawn over the page selected later, so
+    ''' every page but the selected one is hidden again.
+    ''' </summary>
+    Private Sub HideOtherTabPages()
+        For Each page As TabPage In TabControl1.TabPages
+            If page IsNot TabControl1.SelectedTab Then page.Hide()
+        Next
     End Sub
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click

@@ -58,7 +58,9 @@ Public MustInherit Class FormTest
                 If answer Is Nothing Then
                     form.DialogResult = DialogResult.Cancel
                 Else
-                    CType(owner.GetValue(form), FileDialog).FileName = answer
+                    Dim dialog As FileDialog = CType(owner.GetValue(form), FileDialog)
+                    dialog.FileName = answer
+                    GetType(FileDialog).GetField("disable_form_closed_event", flags).SetValue(dialog, True)
                     form.DialogResult = DialogResult.OK
                 End If
             End If
