@@ -136,6 +136,14 @@ Partial Public Class frmReservoirInfo
         Next
     End Sub
 
+    ''' <summary>
+    ''' Mono validates every bound box before a form closes and cannot read an empty box, such as a
+    ''' missing PALIS code, back as a null number, so that check would keep this screen open.
+    ''' </summary>
+    Private Sub frmReservoirInfo_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+        e.Cancel = False
+    End Sub
+
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         frmBathymetry.Show()
     End Sub
