@@ -1136,7 +1136,7 @@ Partial Public Class frmReservoirInfo
                     Dim ct2 As Integer = 1
                     Do
                         mnthname = MonthName(ct2)
-                        sw.WriteLine(mnthname & " " & relArr(ct2))
+                        sw.WriteLine(mnthname & " " & dayswd(ct2))
                         ct2 = ct2 + 1
                     Loop While ct2 <= 12
 
@@ -1145,7 +1145,7 @@ Partial Public Class frmReservoirInfo
                     Dim ct3 As Integer = 1
                     Do
                         mnthname = MonthName(ct3)
-                        sw.WriteLine(mnthname & " " & releaseArr(ct3))
+                        sw.WriteLine(mnthname & " " & daysrelease(ct3))
                         ct3 = ct3 + 1
                     Loop While ct3 <= 12
 
