@@ -980,7 +980,7 @@ Partial Public Class frmSeriesAnalysis
                         Else
                             ' sum the aquifer response to earlier changes in lake level
                             Dim mcount As Integer
-                            For mcount = m - 1 To 1 Step -1
+                            For mcount = m - 1 To 0 Step -1
                                 If m - mcount > (2.5 * width_of_aquifer ^ 2 * s_coefficient / transmissivity) Then
                                     Exit For
                                 End If

@@ -146,10 +146,10 @@ Partial Public Class frmSeriesAnalysis
                 frmSystemReleases.Controls.Add(txt10_1)
                 frmSystemReleases.Controls.Add(txt11_1)
                 frmSystemReleases.Controls.Add(txt12_1)
-                'Next set the resCount field in the data entry form as the number of reservoirs so that I don't have to make any changes to other code to check how many reservoirs exist
-                frmSystemReleases.txtResCount.Text = CStr(numberReservoirs)
 
             Next
+            'Next set the resCount field in the data entry form as the number of reservoirs so that I don't have to make any changes to other code to check how many reservoirs exist
+            frmSystemReleases.txtResCount.Text = CStr(numberReservoirs)
 
             ' This is set before the dialog opens so that the next click takes the compare branch.
             ' Building again would add a second set of controls with the same names.

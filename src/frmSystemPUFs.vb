@@ -49,8 +49,9 @@ Public Class frmSystemPUFs
             m = m + 1
         Loop
 
-        ' Hide keeps the form and its entered values available.
-        Me.Hide()
+        ' Setting the dialog result ends ShowDialog and keeps the form and its entered values, and
+        ' under Mono it also gives back the screens that ShowDialog disabled, which Hide does not.
+        Me.DialogResult = DialogResult.OK
     End Sub
 
     Private Sub frmSystemPUFs_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load

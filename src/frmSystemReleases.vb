@@ -36,8 +36,9 @@ Public Class frmSystemReleases
         Next
 
 
-        ' Hiding keeps the boxes and their values alive to be read afterwards.
-        Me.Hide()
+        ' Setting the dialog result ends ShowDialog and keeps the form and its entered values, and
+        ' under Mono it also gives back the screens that ShowDialog disabled, which Hide does not.
+        Me.DialogResult = DialogResult.OK
 
     End Sub
 

@@ -6,13 +6,14 @@ Imports FirmYield3.FY3DataDataSetTableAdapters
 
 ''' <summary>
 ''' What every test shares: a fresh database in a temporary folder, a timer that closes each message
-''' box and records its text and answers each file dialog with the next queued path (Nothing
-''' cancels), reservoirs stored through the program's own table adapters, and the closing of every
-''' form afterwards.
+''' box and records its text, answers each file dialog with the next queued path (Nothing cancels)
+''' and hands any other modal form to the next queued action, reservoirs stored through the
+''' program's own table adapters, and the closing of every form afterwards.
 ''' </summary>
 Public MustInherit Class FormTest
     Protected Messages As New List(Of String)
     Protected Answers As New Queue(Of String)
+    Protected Dialogs As New Queue(Of Action(Of Form))
     Protected Folder As String
     Private WithEvents watcher As Timer
 
@@ -26,6 +27,7 @@ Public MustInherit Class FormTest
         AppDomain.CurrentDomain.SetData("DataDirectory", Folder)
         Messages.Clear()
         Answers.Clear()
+        Dialogs.Clear()
         watcher = New Timer With {.Interval = 20}
         watcher.Start()
     End Sub
@@ -63,6 +65,16 @@ Public MustInherit Class FormTest
                     GetType(FileDialog).GetField("disable_form_closed_event", flags).SetValue(dialog, True)
                     form.DialogResult = DialogResult.OK
                 End If
+            ElseIf form.Modal AndAlso Dialogs.Count > 0 Then
+                Dim act As Action(Of Form) = Dialogs.Dequeue()
+                form.BeginInvoke(New Action(Sub()
+                                                Try
+                                                    act(form)
+                                                Catch ex As Exception
+                                                    Messages.Add(ex.Message)
+                                                    form.DialogResult = DialogResult.Cancel
+                                                End Try
+                                            End Sub))
             End If
         Next
     End Sub
