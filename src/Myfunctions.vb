@@ -73,11 +73,12 @@ Module Myfunctions
     End Function
     Function Interp(ByVal independent As Double(), ByVal dependent As Double(), ByVal count As Integer, ByVal xval As Double)
         Dim xm, xn, ym, yn, interpvalue As Double
-        For x As Integer = 1 To count
-            ' Independent values must ascend from index 1, and outside the table the end value is
-            ' returned. Between (1,10) and (2,20), 1.5 gives 15.
+        For x As Integer = 0 To count - 1
+            ' Rows 0 to count - 1 are read, independent values ascending. At or below the first
+            ' row the first value is returned, above the last row the last value. Between (1,10)
+            ' and (2,20), 1.5 gives 15.
             If xval <= independent(x) Then
-                If x = 1 Then
+                If x = 0 Then
                     interpvalue = dependent(x)
                     Exit For
                 Else
@@ -88,7 +89,7 @@ Module Myfunctions
                     interpvalue = ym + (xval - xm) * ((yn - ym) / (xn - xm))
                     Exit For
                 End If
-            ElseIf x = count Then
+            ElseIf x = count - 1 Then
                 interpvalue = dependent(x)
             End If
         Next

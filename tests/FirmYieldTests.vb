@@ -31,6 +31,24 @@ Public Class FirmYieldTests
     End Sub
 
     <Test>
+    Public Sub InterpReadsTheContoursFromTheFirstRow()
+        ' Filled from index 0 with count rows, as both analyses fill their bathymetry arrays.
+        Dim volume(200), area(200), elevation(200) As Double
+        Dim contours(,) As Double = {{0, 0, 100}, {200, 0.05, 110}, {500, 0.1, 120}, {900, 0.15, 130}}
+        For row As Integer = 0 To 3
+            volume(row) = contours(row, 0)
+            area(row) = contours(row, 1)
+            elevation(row) = contours(row, 2)
+        Next
+        ' Below and at the first row, midway between the first two, between two later rows, above the last.
+        Dim expected(,) As Double = {{-10, 0, 100}, {0, 0, 100}, {100, 0.025, 105}, {350, 0.075, 115}, {1000, 0.15, 130}}
+        For at As Integer = 0 To 4
+            Assert.AreEqual(expected(at, 1), Myfunctions.Interp(volume, area, 4, expected(at, 0)), 0.0000001, "area at " & expected(at, 0))
+            Assert.AreEqual(expected(at, 2), Myfunctions.Interp(volume, elevation, 4, expected(at, 0)), 0.0000001, "elevation at " & expected(at, 0))
+        Next
+    End Sub
+
+    <Test>
     Public Sub AllowedFailureDaysGiveTheFailurePeriodsDurationAndDeficit()
         AddSupplier(1, "A Water")
         AddReservoir("Alpha", 1, 1000, 1)
