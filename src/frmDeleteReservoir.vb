@@ -10,6 +10,9 @@ Public Class frmDeleteReservoir
     Private Sub fmDeleteReservoir_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' This fill feeds both the combo box and the supplier ID binding.
         Me.TblMainReservoirTableTableAdapter.Fill(Me.FY3DataDataSet.tblMainReservoirTable)
+        ' Under Mono the filled list shows its first reservoir without selecting it, so the list
+        ' is set to the binding's current row, whose supplier ID the text box shows.
+        Me.cboResName.SelectedIndex = Me.TblMainReservoirTableBindingSource.Position
 
     End Sub
 
@@ -21,8 +24,9 @@ Public Class frmDeleteReservoir
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDelete.Click
         ' SelectedValue is the Reservoir_ID; with no selection it converts to 0.
         Dim selectedResID As Integer = Me.cboResName.SelectedValue
-        ' txtSupplierID is bound to the SupplierID of the reservoir selected in the combo box.
-        ' Empty text fails the Integer conversion and throws.
+        ' txtSupplierID is bound to the SupplierID of the reservoir selected in the combo box. It is
+        ' empty when no reservoir is left to delete, and then there is nothing to do.
+        If String.IsNullOrEmpty(Me.txtSupplierID.Text) Then Exit Sub
         Dim SupID As Integer = Me.txtSupplierID.Text
         Dim NRes As Integer
 

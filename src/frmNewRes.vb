@@ -73,6 +73,18 @@ Public Class frmNewRes
             MsgBox("Value for public water supplier ID must be numeric.")
             Exit Sub
         End If
+        If Not String.IsNullOrEmpty(txtPALIS.Text) And Not IsNumeric(txtPALIS.Text) Then
+            MsgBox("Value for PALIS code must be numeric")
+            Exit Sub
+        End If
+        If Not String.IsNullOrEmpty(txtSpillway.Text) And Not IsNumeric(txtSpillway.Text) Then
+            MsgBox("Value for spillway elevation must be numeric")
+            Exit Sub
+        End If
+        If Not String.IsNullOrEmpty(txtIntake.Text) And Not IsNumeric(txtIntake.Text) Then
+            MsgBox("Value for elevation of lowest intake must be numeric")
+            Exit Sub
+        End If
         'Verify that the public water supplier ID does not have a name currently assigned if a new water supplier is being added and text has been entered in the ID field
         If cboSupplierName.Text = "Add a new water supplier" Then
             If Not String.IsNullOrEmpty(txtPWSID.Text) Then
@@ -106,6 +118,10 @@ Public Class frmNewRes
         Next
         'if new water supplier is being added, check if name is being used
         If cboSupplierName.Text = "Add a new water supplier" Then
+            If txtNewSupplierName.Text = "" Then
+                MsgBox("Please enter a water supplier")
+                Exit Sub
+            End If
             pNewSupplierName = txtNewSupplierName.Text
             TblPublicWaterSuppliersTableAdapter.Fill(Me.FY3DataDataSet.tblPublicWaterSuppliers)
             atble = FY3DataDataSet.tblPublicWaterSuppliers
@@ -151,10 +167,6 @@ Public Class frmNewRes
         Me.TblMainReservoirTableTableAdapter.FillByResName(Me.FY3DataDataSet.tblMainReservoirTable, strName)
         'Determine if new water supplier was added.  If so, update database.  if not, do not update water supplier table
         If cboSupplierName.Text = "Add a new water supplier" Then
-            If txtNewSupplierName.Text = "" Then
-                MsgBox("Please enter a water supplier")
-                Exit Sub
-            End If
             ' The supplier row is saved after the reservoir row, and both use the same ID from
             ' txtPWSID.
             row2 = Me.FY3DataDataSet.tblPublicWaterSuppliers.NewRow()
@@ -294,6 +306,8 @@ Public Class frmNewRes
         Catch
             MessageBox.Show("Error reading bathymetry file.  Please check file and try again.")
             Exit Sub
+        Finally
+            reader.Close()
         End Try
 dovalidation:
         'data validation
@@ -458,10 +472,15 @@ done:
         Catch
             MessageBox.Show("Error reading daily data file.  Please check file and try again or press Cancel to exit.")
             Exit Sub
+        Finally
+            reader.Close()
         End Try
 
 
         'write data to db
+        ' The form takes no clicks while the rows are written, so the import can neither start
+        ' again nor be cancelled halfway.
+        Me.Enabled = False
         ToolStripStatusLabel1.Text = "Uploading data"
         Application.DoEvents()
         Dim strId As Integer
@@ -481,8 +500,7 @@ done:
             Me.FY3DataDataSet.tblDailyClimate.Rows.Add(climrow)
             'update progress bar
             If i Mod 1000 = 0 Then ProgressBar1.Value = ProgressBar1.Value + 10
-            ' DoEvents lets the status label and progress bar repaint during the long loops. It
-            ' also lets other clicks on the form be handled mid-import.
+            ' DoEvents lets the status label and progress bar repaint during the long loops.
             Application.DoEvents()
         Next
         ' update database with climate data
@@ -505,6 +523,7 @@ done:
         Next
         ' update database
         Me.TblDailyStreamflowTableAdapter.Update(Me.FY3DataDataSet.tblDailyStreamflow)
+        Me.Enabled = True
         btnAddClimate.Enabled = False
         ' Continue is enabled only once the bathymetry, daily data and peak usage steps have all
         ' been stored.
@@ -571,9 +590,10 @@ done:
                 Me.TblPublicWaterSuppliersTableAdapter.Update(Me.FY3DataDataSet.tblPublicWaterSuppliers)
             End If
         Else
-            'Main reservoir table was not initiated
+            'Main reservoir table was not initiated, so no step has stored anything
             frmSelectAnalysis.Show()
             Me.Close()
+            Exit Sub
         End If
         ' Each block below mirrors one step button: a disabled button means that step stored rows
         ' keyed by this reservoir ID.

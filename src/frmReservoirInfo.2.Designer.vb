@@ -767,7 +767,7 @@ Partial Class frmReservoirInfo
         '
         'txtOtherwd12
         '
-        Me.txtOtherwd12.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TblWaterUseBindingSource, "Release_Mgal", True))
+        Me.txtOtherwd12.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TblWaterUseBindingSource, "OtherWd_Mgal", True))
         Me.txtOtherwd12.Location = New System.Drawing.Point(356, 350)
         Me.txtOtherwd12.Name = "txtOtherwd12"
         Me.txtOtherwd12.ReadOnly = True
@@ -781,7 +781,7 @@ Partial Class frmReservoirInfo
         '
         'txtOtherwd11
         '
-        Me.txtOtherwd11.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TblWaterUseBindingSource, "Release_Mgal", True))
+        Me.txtOtherwd11.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TblWaterUseBindingSource, "OtherWd_Mgal", True))
         Me.txtOtherwd11.Location = New System.Drawing.Point(356, 324)
         Me.txtOtherwd11.Name = "txtOtherwd11"
         Me.txtOtherwd11.ReadOnly = True
@@ -790,7 +790,7 @@ Partial Class frmReservoirInfo
         '
         'txtOtherwd10
         '
-        Me.txtOtherwd10.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TblWaterUseBindingSource, "Release_Mgal", True))
+        Me.txtOtherwd10.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TblWaterUseBindingSource, "OtherWd_Mgal", True))
         Me.txtOtherwd10.Location = New System.Drawing.Point(356, 298)
         Me.txtOtherwd10.Name = "txtOtherwd10"
         Me.txtOtherwd10.ReadOnly = True
@@ -799,7 +799,7 @@ Partial Class frmReservoirInfo
         '
         'txtOtherwd9
         '
-        Me.txtOtherwd9.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TblWaterUseBindingSource, "Release_Mgal", True))
+        Me.txtOtherwd9.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TblWaterUseBindingSource, "OtherWd_Mgal", True))
         Me.txtOtherwd9.Location = New System.Drawing.Point(356, 272)
         Me.txtOtherwd9.Name = "txtOtherwd9"
         Me.txtOtherwd9.ReadOnly = True
@@ -808,7 +808,7 @@ Partial Class frmReservoirInfo
         '
         'txtOtherwd8
         '
-        Me.txtOtherwd8.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TblWaterUseBindingSource, "Release_Mgal", True))
+        Me.txtOtherwd8.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TblWaterUseBindingSource, "OtherWd_Mgal", True))
         Me.txtOtherwd8.Location = New System.Drawing.Point(356, 246)
         Me.txtOtherwd8.Name = "txtOtherwd8"
         Me.txtOtherwd8.ReadOnly = True
@@ -817,7 +817,7 @@ Partial Class frmReservoirInfo
         '
         'txtOtherwd7
         '
-        Me.txtOtherwd7.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TblWaterUseBindingSource, "Release_Mgal", True))
+        Me.txtOtherwd7.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TblWaterUseBindingSource, "OtherWd_Mgal", True))
         Me.txtOtherwd7.Location = New System.Drawing.Point(356, 220)
         Me.txtOtherwd7.Name = "txtOtherwd7"
         Me.txtOtherwd7.ReadOnly = True
@@ -826,7 +826,7 @@ Partial Class frmReservoirInfo
         '
         'txtOtherwd5
         '
-        Me.txtOtherwd5.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TblWaterUseBindingSource, "Release_Mgal", True))
+        Me.txtOtherwd5.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TblWaterUseBindingSource, "OtherWd_Mgal", True))
         Me.txtOtherwd5.Location = New System.Drawing.Point(356, 168)
         Me.txtOtherwd5.Name = "txtOtherwd5"
         Me.txtOtherwd5.ReadOnly = True
@@ -835,7 +835,7 @@ Partial Class frmReservoirInfo
         '
         'txtOtherwd6
         '
-        Me.txtOtherwd6.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TblWaterUseBindingSource, "Release_Mgal", True))
+        Me.txtOtherwd6.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TblWaterUseBindingSource, "OtherWd_Mgal", True))
         Me.txtOtherwd6.Location = New System.Drawing.Point(356, 194)
         Me.txtOtherwd6.Name = "txtOtherwd6"
         Me.txtOtherwd6.ReadOnly = True
@@ -844,7 +844,7 @@ Partial Class frmReservoirInfo
         '
         'txtOtherwd4
         '
-        Me.txtOtherwd4.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TblWaterUseBindingSource, "Release_Mgal", True))
+        Me.txtOtherwd4.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TblWaterUseBindingSource, "OtherWd_Mgal", True))
         Me.txtOtherwd4.Location = New System.Drawing.Point(356, 142)
         Me.txtOtherwd4.Name = "txtOtherwd4"
         Me.txtOtherwd4.ReadOnly = True
@@ -853,7 +853,7 @@ Partial Class frmReservoirInfo
         '
         'txtOtherwd2
         '
-        Me.txtOtherwd2.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TblWaterUseBindingSource, "Release_Mgal", True))
+        Me.txtOtherwd2.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TblWaterUseBindingSource, "OtherWd_Mgal", True))
         Me.txtOtherwd2.Location = New System.Drawing.Point(356, 90)
         Me.txtOtherwd2.Name = "txtOtherwd2"
         Me.txtOtherwd2.ReadOnly = True
@@ -862,7 +862,7 @@ Partial Class frmReservoirInfo
         '
         'txtOtherwd3
         '
-        Me.txtOtherwd3.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TblWaterUseBindingSource, "Release_Mgal", True))
+        Me.txtOtherwd3.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TblWaterUseBindingSource, "OtherWd_Mgal", True))
         Me.txtOtherwd3.Location = New System.Drawing.Point(356, 116)
         Me.txtOtherwd3.Name = "txtOtherwd3"
         Me.txtOtherwd3.ReadOnly = True
@@ -871,7 +871,7 @@ Partial Class frmReservoirInfo
         '
         'txtOtherwd1
         '
-        Me.txtOtherwd1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TblWaterUseBindingSource, "Release_Mgal", True))
+        Me.txtOtherwd1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.TblWaterUseBindingSource, "OtherWd_Mgal", True))
         Me.txtOtherwd1.Location = New System.Drawing.Point(356, 64)
         Me.txtOtherwd1.Name = "txtOtherwd1"
         Me.txtOtherwd1.ReadOnly = True

@@ -58,7 +58,7 @@ Partial Public Class frmReservoirInfo
         Dim cn As Integer = 1
         For cn = 1 To 12
             txtbox = TabControl1.TabPages(1).Controls.Item("txtPUF" & cn)
-            pufsum = pufsum + Convert.ToDouble(txtbox.Text)
+            pufsum = pufsum + CDbl(txtbox.Text)
         Next cn
         ' Rounds to 2 decimals so that floating point sums such as 11.9999999 still pass. The
         ' factors must average 1, so the mean daily withdrawal over a year equals the tested
@@ -105,11 +105,14 @@ Partial Public Class frmReservoirInfo
 
         If String.IsNullOrEmpty(txtPctStorage.Text) = True Then
             txtPctStorage.Text = 0
-        ElseIf String.IsNullOrEmpty(txtPctStorage1.Text) = True Then
+        End If
+        If String.IsNullOrEmpty(txtPctStorage1.Text) = True Then
             txtPctStorage1.Text = 0
-        ElseIf String.IsNullOrEmpty(txtPctStorage2.Text) = True Then
+        End If
+        If String.IsNullOrEmpty(txtPctStorage2.Text) = True Then
             txtPctStorage2.Text = 0
-        ElseIf IsNumeric(txtPctStorage.Text) = False Then
+        End If
+        If IsNumeric(txtPctStorage.Text) = False Then
             MsgBox("Non-numeric value entered for demand reduction strategy.  Please try again")
             Exit Sub
         ElseIf IsNumeric(txtPctStorage1.Text) = False Then
@@ -130,11 +133,14 @@ Partial Public Class frmReservoirInfo
         End If
         If String.IsNullOrEmpty(txtDemandReduction.Text) = True Then
             txtDemandReduction.Text = 0
-        ElseIf String.IsNullOrEmpty(txtDemandReduction1.Text) = True Then
+        End If
+        If String.IsNullOrEmpty(txtDemandReduction1.Text) = True Then
             txtDemandReduction1.Text = 0
-        ElseIf String.IsNullOrEmpty(txtDemandReduction2.Text) = True Then
+        End If
+        If String.IsNullOrEmpty(txtDemandReduction2.Text) = True Then
             txtDemandReduction2.Text = 0
-        ElseIf IsNumeric(txtDemandReduction.Text) = False Then
+        End If
+        If IsNumeric(txtDemandReduction.Text) = False Then
             MsgBox("Non-numeric value entered for demand reduction strategy.  Please try again")
             Exit Sub
         ElseIf IsNumeric(txtDemandReduction1.Text) = False Then
@@ -910,6 +916,22 @@ Partial Public Class frmReservoirInfo
             Qbal = dwLocal(cy) + groundLocal(cy) + BugMaxStor - relArr(cy) _
                 - releaseArr(cy) + GAsum(cy)
 
+            'add winter contributions for Dillsburg
+            If resID = 67 Then
+                If cy = 0 Then
+                    winter = dillQ(cy)
+                Else
+                    winter = dillQ(cy) + unctr(cy - 1)
+                End If
+
+                If winter > 3 Then
+                    winter = 3
+                End If
+                If Month(CDate(outstring(cy))) > 2 And Month(CDate(outstring(cy))) < 6 Then
+                    Qbal = Qbal + winter
+                End If
+            End If
+
             'withdrawal that can be met from the available storage
             If Qbal < deadstor Then
                 defSpill(cy) = 0
@@ -1080,7 +1102,7 @@ Partial Public Class frmReservoirInfo
         If asker = True Then
             'save simulation summary to specified location
             Dim dlg As New SaveFileDialog
-            dlg.Filter = "Text (comma delimited)|.txt"
+            dlg.Filter = "Text (comma delimited)|*.txt"
             dlg.DefaultExt = "txt"
             dlg.Title = "Save Simulation Summary File"
             Dim file As String
@@ -1175,7 +1197,7 @@ Partial Public Class frmReservoirInfo
 
             'save file dialog window
             Dim dlg2 As New SaveFileDialog
-            dlg2.Filter = "Text (comma delimited)|.txt"
+            dlg2.Filter = "Text (comma delimited)|*.txt"
             dlg2.DefaultExt = "txt"
             dlg2.Title = "Save Daily Time Series Data File"
             Dim file2 As String

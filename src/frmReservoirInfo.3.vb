@@ -361,14 +361,12 @@ Partial Public Class frmReservoirInfo
         ' Implicit conversion; a non-numeric reservoir ID throws here before anything is exported.
         resid = txtResID.Text
         TblDailyStreamflowTableAdapter.FillByResID(Me.FY3DataDataSet.tblDailyStreamflow, resid)
-        ReDim streamflow(16072)
-        ReDim time(16072)
+        ReDim streamflow(Me.FY3DataDataSet.tblDailyStreamflow.Rows.Count)
+        ReDim time(Me.FY3DataDataSet.tblDailyStreamflow.Rows.Count)
         table = Me.FY3DataDataSet.tblDailyStreamflow
 
-        ' Reads exactly 16071 rows, indices 0 through 16070, in table order. A table with fewer
-        ' rows throws on Rows(x) before the save dialog opens. Any rows after index 16070 are not
-        ' exported.
-        For x = 0 To 16070 Step 1
+        ' Reads every row of the reservoir's daily record, in table order.
+        For x = 0 To table.Rows.Count - 1 Step 1
             time(x) = table.Rows(x)("Date")
             streamflow(x) = table.Rows(x)("Streamflow")
         Next
@@ -399,12 +397,11 @@ Partial Public Class frmReservoirInfo
         Using outputFile As StreamWriter = System.IO.File.CreateText(filePath)
             Dim line As String
             outputFile.WriteLine("date,Streamflow (cfs)")
-            ' Writes the same 16071 entries that were read above, one date and one flow per line.
-            For i = 0 To 16070
-                ' CStr formats both values with the current culture, so the date text and decimal
-                ' separator follow the user's regional settings. A culture that uses a decimal
-                ' comma puts an extra comma in each line.
-                line = CStr(time(i)) + "," + CStr(streamflow(i))
+            ' Writes the same entries that were read above, one date and one flow per line.
+            For i = 0 To table.Rows.Count - 1
+                ' The date text follows the user's regional settings. The flow is written with a
+                ' decimal point, so a culture with a decimal comma adds no column.
+                line = CStr(time(i)) + "," + streamflow(i).ToString(Globalization.CultureInfo.InvariantCulture)
                 outputFile.WriteLine(line)
             Next
         End Using

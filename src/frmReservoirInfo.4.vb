@@ -9,16 +9,15 @@ Partial Public Class frmReservoirInfo
         ' query runs.
         resID = txtResID.Text
         TblDailyClimateTableAdapter.FillByResID(FY3DataDataSet.tblDailyClimate, resID)
-        Dim Precip(16072) As Double
-        Dim Dt(16072) As Date
-        Dim Evap(16072) As Double
+        Dim Precip(FY3DataDataSet.tblDailyClimate.Rows.Count) As Double
+        Dim Dt(FY3DataDataSet.tblDailyClimate.Rows.Count) As Date
+        Dim Evap(FY3DataDataSet.tblDailyClimate.Rows.Count) As Double
 
         Dim pTblClimate As DataTable
         pTblClimate = FY3DataDataSet.tblDailyClimate
 
-        ' The record must hold at least 16071 rows, and any rows beyond index 16070 are neither
-        ' read nor exported.
-        For i As Integer = 0 To 16070
+        ' Every row of the reservoir's daily record is read and exported.
+        For i As Integer = 0 To pTblClimate.Rows.Count - 1
             Dt(i) = pTblClimate.Rows(i).Item("Date")
             Precip(i) = pTblClimate.Rows(i).Item("precip")
             Evap(i) = pTblClimate.Rows(i).Item("evap")
@@ -28,7 +27,7 @@ Partial Public Class frmReservoirInfo
         Dim str As String
 
         Dim dlgSave As New SaveFileDialog
-        dlgSave.Filter = "Text (comma delimited)|.txt"
+        dlgSave.Filter = "Text (comma delimited)|*.txt"
         dlgSave.DefaultExt = "txt"
 
         Using (dlgSave)
@@ -45,9 +44,9 @@ Partial Public Class frmReservoirInfo
         ' Write the out file line by line
         Using sw As StreamWriter = File.CreateText(strFileName)
             sw.WriteLine("date,precipitation(hundredths of inches), evaporation (hundredths of inches)")
-            For iRecord As Integer = 0 To 16070
-                ' create a string containing a comma delimited line of output values
-                str = Dt(iRecord) & "," & Precip(iRecord) & "," & Evap(iRecord)
+            For iRecord As Integer = 0 To pTblClimate.Rows.Count - 1
+                ' create a string containing a comma delimited line of output values, numbers with a decimal point
+                str = Dt(iRecord) & "," & Precip(iRecord).ToString(Globalization.CultureInfo.InvariantCulture) & "," & Evap(iRecord).ToString(Globalization.CultureInfo.InvariantCulture)
                 sw.WriteLine(str)
             Next iRecord
         End Using
@@ -85,7 +84,7 @@ Partial Public Class frmReservoirInfo
         Dim str As String
 
         Dim dlgSave As New SaveFileDialog
-        dlgSave.Filter = "Text (comma delimited)|.txt"
+        dlgSave.Filter = "Text (comma delimited)|*.txt"
         dlgSave.DefaultExt = "txt"
 
         Using (dlgSave)
@@ -102,8 +101,9 @@ Partial Public Class frmReservoirInfo
         Using sw As StreamWriter = File.CreateText(strFileName)
             sw.WriteLine("elevation(ft), lake volume(Mgal), surface area (sq mi), perimeter in contact with sand and gravel (ft)")
             For i = 0 To lastRow - 1
-                ' create a string containing a comma delimited line of output values
-                str = Elev(i) & "," & Vol(i) & "," & area(i) & "," & lInCon(i) & ","
+                ' create a string containing a comma delimited line of output values, numbers with a decimal point
+                str = Elev(i).ToString(Globalization.CultureInfo.InvariantCulture) & "," & Vol(i).ToString(Globalization.CultureInfo.InvariantCulture) & "," & _
+                    area(i).ToString(Globalization.CultureInfo.InvariantCulture) & "," & lInCon(i).ToString(Globalization.CultureInfo.InvariantCulture) & ","
                 sw.WriteLine(str)
             Next i
         End Using

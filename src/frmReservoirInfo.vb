@@ -66,9 +66,8 @@ Partial Public Class frmReservoirInfo
         ''''Water use tab load
         Try
             ' One Try covers all 36 monthly queries. If one query or conversion fails, the boxes
-            ' after it keep their earlier text while those before it keep the new values. The
-            ' failure is swallowed without notice. Peak usage factors show four decimals, e.g.
-            ' 1.23456 becomes "1.2346".
+            ' after it keep their earlier text while those before it keep the new values, and a
+            ' message says so. Peak usage factors show four decimals, e.g. 1.23456 becomes "1.2346".
             txtPUF1.Text = Format(TblWaterUseTableAdapter.PeakUsageFactorQuery(resid, 1), "0.0000")
             txtPUF2.Text = Format(TblWaterUseTableAdapter.PeakUsageFactorQuery(resid, 2), "0.0000")
             txtPUF3.Text = Format(TblWaterUseTableAdapter.PeakUsageFactorQuery(resid, 3), "0.0000")
@@ -110,6 +109,7 @@ Partial Public Class frmReservoirInfo
             txtOtherwd11.Text = TblWaterUseTableAdapter.OtherWdQuery(resid, 11)
             txtOtherwd12.Text = TblWaterUseTableAdapter.OtherWdQuery(resid, 12)
         Catch
+            MessageBox.Show("Error reading the monthly water use data of this reservoir.  Please check the peak usage factors, releases and withdrawals shown.")
         End Try
         'Round text boxes
 

@@ -49,7 +49,7 @@ Partial Class frmSelectSupplier
         '
         'ComboBox1
         '
-        Me.ComboBox1.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.TblPublicWaterSuppliersBindingSource, "PublicWaterSupplierID", True))
+        Me.ComboBox1.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.TblPublicWaterSuppliersBindingSource, "PublicWaterSupplierID", True, System.Windows.Forms.DataSourceUpdateMode.Never))
         Me.ComboBox1.FormattingEnabled = True
         Me.ComboBox1.Location = New System.Drawing.Point(85, 94)
         Me.ComboBox1.Name = "ComboBox1"

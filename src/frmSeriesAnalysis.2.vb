@@ -5,7 +5,7 @@ Partial Public Class frmSeriesAnalysis
     ''' Checks the system entered on the form, then works through entries 1 to ressys in list order.
     ''' For each entry it searches for the largest daily withdrawal (Safety) the 16071-day record
     ''' can sustain within FailDays failure days. It then reruns that yield once to build the daily
-    ''' series and stores what the entry passes downstream in DRAIN under its reservoir ID. The
+    ''' series and stores what the entry passes downstream in DRAIN under its entry number. The
     ''' system yield shown is the last entry's yield. Any failed check shows a message and stops
     ''' before the simulation.
     ''' </summary>
@@ -44,11 +44,14 @@ Partial Public Class frmSeriesAnalysis
         End If
         If String.IsNullOrEmpty(txtPctStorage.Text) Then
             txtPctStorage.Text = 0
-        ElseIf String.IsNullOrEmpty(txtPctStorage1.Text) Then
+        End If
+        If String.IsNullOrEmpty(txtPctStorage1.Text) Then
             txtPctStorage1.Text = 0
-        ElseIf String.IsNullOrEmpty(txtPctStorage2.Text) Then
+        End If
+        If String.IsNullOrEmpty(txtPctStorage2.Text) Then
             txtPctStorage2.Text = 0
-        ElseIf Not IsNumeric(txtPctStorage.Text) Then
+        End If
+        If Not IsNumeric(txtPctStorage.Text) Then
             MsgBox("Non-numeric value entered for demand reduction strategy.  Please try again")
             Exit Sub
         ElseIf Not IsNumeric(txtPctStorage1.Text) Then
@@ -70,11 +73,14 @@ Partial Public Class frmSeriesAnalysis
 
         If String.IsNullOrEmpty(txtPctReduction.Text) Then
             txtPctReduction.Text = 0
-        ElseIf String.IsNullOrEmpty(txtPctReduction1.Text) Then
+        End If
+        If String.IsNullOrEmpty(txtPctReduction1.Text) Then
             txtPctReduction1.Text = 0
-        ElseIf String.IsNullOrEmpty(txtPctReduction2.Text) Then
+        End If
+        If String.IsNullOrEmpty(txtPctReduction2.Text) Then
             txtPctReduction2.Text = 0
-        ElseIf Not IsNumeric(txtPctReduction.Text) Then
+        End If
+        If Not IsNumeric(txtPctReduction.Text) Then
             MsgBox("Non-numeric value entered for demand reduction strategy.  Please try again")
             Exit Sub
         ElseIf Not IsNumeric(txtPctReduction1.Text) Then
@@ -234,8 +240,8 @@ Partial Public Class frmSeriesAnalysis
 
             Next
 
-            ' A feeder must appear among entries 1 to r. Together with the check above, this lets
-            ' entries be simulated in list order with each feeder done before its receiver.
+            ' A feeder must appear among the entries before r. Together with the check above, this
+            ' lets entries be simulated in list order with each feeder done before its receiver.
             Dim someGood As Boolean = False
             ' error trap to assure that any reservoir that is a feeder reservoir for
             ' another reservoir must be entered into the model first
@@ -250,7 +256,7 @@ Partial Public Class frmSeriesAnalysis
                     Else
                         Dim FeedName As String = cboFeeder.SelectedItem
                         someGood = False
-                        For s As Integer = 1 To r
+                        For s As Integer = 1 To r - 1
                             Dim cboResName As ComboBox
                             cboResName = CType(Me.Controls("cboResName" & s), ComboBox)
                             If cboResName.SelectedItem = FeedName Then
@@ -287,7 +293,7 @@ Partial Public Class frmSeriesAnalysis
             Dim OutflowVolume(20000) As Double ' uncontrolled spill from the reservoir
             Dim Streamflow(16072) As Double
             Dim DRAIN_SUM(22000) As Double ' inflow from feeder reservoirs
-            Dim DRAIN(100, 22000) As Double ' drainage from upstream reservoir in the series, by reservoir ID
+            Dim DRAIN(100, 22000) As Double ' drainage from upstream reservoir in the series, by entry number
 
             ' Each entry has 100 progress units. Every step size adds 10, and widening the search
             ' window subtracts 10.
@@ -345,9 +351,9 @@ Partial Public Class frmSeriesAnalysis
                 ElseIf FeedBox1.SelectedItem Is Nothing Then
                     Feeder1(r) = Nothing
                 Else
-                    ' This ID must equal the resid the feeder used when it stored its drainage.
-                    ' Otherwise DRAIN_SUM reads a row that no entry has filled.
-                    Feeder1(r) = TblMainReservoirTableTableAdapter.ScalarQueryGetResID(FeedBox1.Text)
+                    ' The feeder's entry number, under which it stored its drainage. The checks
+                    ' above put every feeder in an earlier entry.
+                    Feeder1(r) = Array.IndexOf(ResGraph, FeedBox1.Text)
                 End If
                 Dim FeedBox2 As ComboBox
                 FeedBox2 = CType(Me.Controls("cboFeeder2" & r), ComboBox)
@@ -356,7 +362,7 @@ Partial Public Class frmSeriesAnalysis
                 ElseIf FeedBox2.SelectedItem Is Nothing Then
                     Feeder2(r) = Nothing
                 Else
-                    Feeder2(r) = TblMainReservoirTableTableAdapter.ScalarQueryGetResID(FeedBox2.Text)
+                    Feeder2(r) = Array.IndexOf(ResGraph, FeedBox2.Text)
                 End If
 
                 Dim FeedBox3 As ComboBox
@@ -366,7 +372,7 @@ Partial Public Class frmSeriesAnalysis
                 ElseIf FeedBox3.SelectedItem Is Nothing Then
                     Feeder3(r) = Nothing
                 Else
-                    Feeder3(r) = TblMainReservoirTableTableAdapter.ScalarQueryGetResID(FeedBox3.Text)
+                    Feeder3(r) = Array.IndexOf(ResGraph, FeedBox3.Text)
                 End If
                 Dim PumpCap As TextBox
                 PumpCap = CType(Me.Controls("txtPumpCap" & r), TextBox)
@@ -524,7 +530,7 @@ Partial Public Class frmSeriesAnalysis
                         ' final run. Every feeder must therefore be simulated before this entry,
                         ' which the feeder-order checks enforce. Streamflow is divided by the
                         ' database watershed area here, before that area is enlarged further down.
-                        ' DRAIN(0, n) is cleared first because a missing feeder has ID 0.
+                        ' DRAIN(0, n) is cleared first because a missing feeder has entry 0.
                         Streamflow(n) = CDbl(Reservoirdt.Rows(n).Item("Streamflow") * 5.869646882043577E-07 / watershedarea)
                         DRAIN(0, n) = 0
                         DRAIN_SUM(n) = DRAIN(Feeder1(r), n) + DRAIN(Feeder2(r), n) + DRAIN(Feeder3(r), n)
@@ -1184,21 +1190,21 @@ Partial Public Class frmSeriesAnalysis
                         End If
                     End If
 
-                    ' DRAIN is indexed by database reservoir ID, not by entry position, so the
-                    ' receiving entry finds it through its Feeder IDs; IDs must be 100 or less. By
-                    ' Gravity passes spill, withdrawal and controlled release downstream, By Pump
+                    ' DRAIN is indexed by entry number, so the receiving entry finds it through its
+                    ' Feeder entries, whatever the reservoir IDs. By Gravity passes spill,
+                    ' withdrawal and controlled release downstream, By Pump
                     ' passes only the withdrawal, and a terminal entry passes nothing. These
                     ' strings must match the list box items exactly.
                     If ReservoirLinwith(r) = "By Gravity" Then
                         ' spills, withdrawals and controlled releases flow to the receiving reservoir
-                        DRAIN(resid, m) = OutflowVolume(m) + PumpedToReservoir(m) + ControlledRelease_Mgd(m)
+                        DRAIN(r, m) = OutflowVolume(m) + PumpedToReservoir(m) + ControlledRelease_Mgd(m)
 
                     ElseIf ReservoirLinwith(r) = "By Pump" Then
                         ' withdrawals are pumped to the receiving reservoir
-                        DRAIN(resid, m) = PumpedToReservoir(m)
+                        DRAIN(r, m) = PumpedToReservoir(m)
                     Else
                         ' reservoir does not feed any other reservoir in the system
-                        DRAIN(resid, m) = 0
+                        DRAIN(r, m) = 0
                     End If
 
                 Next
@@ -1238,7 +1244,7 @@ Partial Public Class frmSeriesAnalysis
                     If r = ressys Then
 
                         Dim sf As New SaveFileDialog
-                        sf.Filter = "Text (comma delimited)|.txt"
+                        sf.Filter = "Text (comma delimited)|*.txt"
                         sf.DefaultExt = "txt"
                         sf.Title = "Save Daily Time Series Data File"
                         Dim savefilename As String
@@ -1310,7 +1316,7 @@ Partial Public Class frmSeriesAnalysis
             End If
 
             Dim sfsum As New SaveFileDialog
-            sfsum.Filter = "Text (comma delimited)|.txt"
+            sfsum.Filter = "Text (comma delimited)|*.txt"
             sfsum.DefaultExt = "txt"
             sfsum.Title = "Save Simulation Summary File"
             Dim savesumfile As String

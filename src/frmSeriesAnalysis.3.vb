@@ -168,16 +168,24 @@ Partial Public Class frmSeriesAnalysis
                 cboResName = DirectCast(Me.Controls("cboresname" & resCoeffIndex), ComboBox)
                 tempSelectedName = CStr(cboResName.SelectedItem)
 
-                'Get the reservoir name from the data entry form
+                'Get the reservoir name from the data entry form; a reservoir added since the grid
+                'was built has no label there
                 SelectedLabel = DirectCast(frmSystemReleases.Controls("lblRes" & resCoeffIndex), Label)
-                labelName = SelectedLabel.Text
+                If SelectedLabel IsNot Nothing Then labelName = SelectedLabel.Text
                 'Compare the two names
-                If labelName <> tempSelectedName Then
+                If SelectedLabel Is Nothing OrElse labelName <> tempSelectedName Then
                     changed = False
                     frmSystemReleases.Close()
+                    Exit For
                 End If
             Next
-            frmSystemReleases.ShowDialog()
+            If changed Then
+                frmSystemReleases.ShowDialog()
+            Else
+                'The closed grid is built again for the reservoirs now entered
+                txtReleasesChanged.Text = "No"
+                Button1_Click(sender, e)
+            End If
         End If
     End Sub
 End Class

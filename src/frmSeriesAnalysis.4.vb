@@ -200,18 +200,23 @@ Fillin3:
                 ' controls as "cboResName".
                 cboCurrentRes = CType(Me.Controls("cboresname" & CurrentIndex), ComboBox)
                 CurrentResName = cboCurrentRes.SelectedItem
-                ' Each current index needs a matching lblRes label on frmSystemPUFs. If the label
-                ' is missing, CType yields Nothing and reading Text throws.
+                ' A reservoir added since the factors were loaded has no lblRes label on
+                ' frmSystemPUFs, and CType yields Nothing.
                 lblSystemPUFsRes = CType(frmSystemPUFs.Controls("lblRes" & CurrentIndex), Label)
-                SystemResName = lblSystemPUFsRes.Text
-                ' Any reservoir renamed or reordered since the factors were loaded clears PUFDone,
-                ' so the dialog is not reopened on this click.
-                If SystemResName <> CurrentResName Then
+                If lblSystemPUFsRes IsNot Nothing Then SystemResName = lblSystemPUFsRes.Text
+                ' Any reservoir added, renamed or reordered since the factors were loaded clears
+                ' PUFDone and closes the old factors form, which is then built again.
+                If lblSystemPUFsRes Is Nothing OrElse SystemResName <> CurrentResName Then
                     PUFDone = False
                     frmSystemPUFs.Close()
+                    Exit For
                 End If
             Next
             If PUFDone = True Then frmSystemPUFs.ShowDialog()
+            If PUFDone = False Then
+                txtPUFchanged.Text = "No"
+                btnEditWU_Click(sender, e)
+            End If
         End If
     End Sub
 

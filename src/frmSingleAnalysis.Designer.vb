@@ -145,7 +145,7 @@ Partial Class frmSingleAnalysis
         '
         'cboSupplier
         '
-        Me.cboSupplier.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.TblPublicWaterSuppliersBindingSource, "PublicWaterSupplierID", True))
+        Me.cboSupplier.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.TblPublicWaterSuppliersBindingSource, "PublicWaterSupplierID", True, System.Windows.Forms.DataSourceUpdateMode.Never))
         Me.cboSupplier.FormattingEnabled = True
         Me.cboSupplier.Location = New System.Drawing.Point(146, 104)
         Me.cboSupplier.Name = "cboSupplier"

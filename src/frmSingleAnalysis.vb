@@ -30,6 +30,8 @@ Public Class frmSingleAnalysis
         ' longer catches a missing supplier choice.
         If cboSupplier.Text = "Select a public water supplier" Then
             MessageBox.Show("Please choose a public water supplier")
+        ElseIf cboReservoir.SelectedValue Is Nothing Then
+            MessageBox.Show("Please choose a reservoir")
         Else
             ' SelectedValue holds Reservoir_ID, the ValueMember of cboReservoir.
             Dim selectedResID As Integer = CType(cboReservoir.SelectedValue, Integer)
@@ -69,6 +71,9 @@ Public Class frmSingleAnalysis
         ' ClearBeforeFill is set, so the bound reservoir list then shows only this supplier's
         ' reservoirs.
         Me.TblMainReservoirTableTableAdapter.FillBySupplierID(Me.FY3DataDataSet.tblMainReservoirTable, SupID)
+        ' Under Mono the refilled list shows its first reservoir without selecting it, so the list
+        ' is set to the binding's current row, as Windows does.
+        cboReservoir.SelectedIndex = TblMainReservoirTableBindingSource.Position
         cboReservoir.Enabled = True
     End Sub
 

@@ -37,7 +37,7 @@ Public Class frmSystemPUFs
                     MsgBox("Non-numeric peak usage factor entered.  Please try again")
                     Exit Sub
                 End If
-                pufSum = pufSum + Convert.ToDouble(pufText)
+                pufSum = pufSum + CDbl(pufText)
             Next
             ' Rounding to 2 places lets small floating-point drift still equal 12, e.g. a sum of
             ' 11.9999999 becomes 12.

@@ -11,13 +11,13 @@ Public Class AddReservoirTests
         Return Shown(Of frmNewRes)()
     End Function
 
-    Private Sub EnterReservoir(ByVal form As frmNewRes, ByVal name As String, ByVal supplier As String)
+    Private Sub EnterReservoir(ByVal form As frmNewRes, ByVal name As String, ByVal supplier As String, Optional ByVal newSupplier As String = "New Water")
         form.txtResName.Text = name
         form.txtCapacity.Text = "100"
         form.txtDA.Text = "10"
         form.cboSupplierName.SelectedItem = supplier
         If supplier = "Add a new water supplier" Then
-            form.txtNewSupplierName.Text = "New Water"
+            form.txtNewSupplierName.Text = newSupplier
             form.txtTown.Text = "Springfield"
         End If
         form.btnAddRes.PerformClick()
@@ -42,9 +42,22 @@ Public Class AddReservoirTests
         EnterReservoir(form, "Quabbin", "Add a new water supplier")
         Dim resID As Integer = CInt(form.txtResID.Text)
         Answers.Enqueue(DailyFile("daily.txt", Days, 2.5))
+        ' Cancel pressed while the rows are being written waits for the import.
+        Dim clicked As Boolean = False
+        Dim clicker As New Timer With {.Interval = 50}
+        AddHandler clicker.Tick, Sub()
+                                     If form.ToolStripStatusLabel1.Text.StartsWith("Uploading") Then
+                                         clicker.Stop()
+                                         form.Button1.PerformClick()
+                                         clicked = True
+                                     End If
+                                 End Sub
+        clicker.Start()
         Dim watch As Stopwatch = Stopwatch.StartNew()
         form.btnAddClimate.PerformClick()
         Assert.Less(watch.Elapsed.TotalSeconds, 30)
+        clicker.Dispose()
+        Assert.IsTrue(clicked)
         Answers.Enqueue(BathymetryFile(100, 110, 120))
         form.btnAddBathy.PerformClick()
         Assert.IsFalse(form.btncontinue.Enabled)
@@ -74,6 +87,10 @@ Public Class AddReservoirTests
         Dim form As frmNewRes = OpenNewReservoir()
         EnterReservoir(form, "", "Old Water")
         EnterReservoir(form, "Wachusett", "Old Water")
+        EnterReservoir(form, "Quabbin", "Add a new water supplier", "")
+        form.txtPALIS.Text = "x"
+        EnterReservoir(form, "Quabbin", "Old Water")
+        form.txtPALIS.Text = ""
         Assert.AreEqual(1, Count("tblMainReservoirTable", "1", 1))
 
         EnterReservoir(form, "Quabbin", "Old Water")
@@ -90,6 +107,7 @@ Public Class AddReservoirTests
 
         CollectionAssert.AreEqual({"Please enter a value for Reservoir Name",
             "The reservoir name you have entered is already in the database.  Please enter a new name for this reservoir",
+            "Please enter a water supplier", "Value for PALIS code must be numeric",
             "Contour data must be in increasing order.  Please sort data file and try again",
             "Daily precipitation, evaporation, and streamflow data must be entered for the entire simulation period, October 1, 1960 - September 30, 2004",
             "Error reading daily data file.  Please check file and try again or press Cancel to exit.",

@@ -94,10 +94,35 @@ Public Class FirmYieldTests
         AddSupplier(1, "A Water")
         AddReservoir("Alpha", 1, 100, 5)
         Dim info As frmReservoirInfo = SingleReservoirTests.OpenInfo("A Water", Messages)
+        For Each blank As TextBox In {info.txtPctStorage, info.txtPctStorage1, info.txtDemandReduction, info.txtDemandReduction1}
+            blank.Text = ""
+        Next
+        Assert.AreEqual("3.24", Calculate(info))
         info.txtPctStorage.Text = "90"
         info.txtDemandReduction.Text = "50"
         Assert.Greater(CDbl(Calculate(info)), 3.24)
         CollectionAssert.IsEmpty(Messages)
+    End Sub
+
+    <Test>
+    Public Sub WinterInflowOfReservoir67ReachesTheDailySeries()
+        AddSupplier(1, "A Water")
+        NumberReservoirsFrom(67)
+        AddReservoir("Alpha", 1, 100, 0)
+        Dim data As New FY3DataDataSet
+        For day As Integer = 0 To Days - 1
+            data.tblDillaStQ.AddtblDillaStQRow(FirstDay.AddDays(day), 1)
+        Next
+        Call New FY3DataDataSetTableAdapters.tblDillaStQTableAdapter().Update(data.tblDillaStQ)
+        Dim info As frmReservoirInfo = SingleReservoirTests.OpenInfo("A Water", Messages)
+        info.chkExport.Checked = True
+        Dim daily As String = Path.Combine(Folder, "daily.txt")
+        Answers.Enqueue(daily)
+        Dim yield As Double = CDbl(Calculate(info))
+        Assert.Greater(yield, 0.2)
+        ' The rerun at the firm yield takes the winter inflow as the search did, so every day delivers it.
+        Dim delivered = File.ReadLines(daily).Skip(2).Select(Function(line) CDbl(line.Split(","c)(2))).ToArray()
+        Assert.AreEqual(yield, delivered.Min(), 0.005)
     End Sub
 
     <Test>

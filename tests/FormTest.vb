@@ -160,6 +160,15 @@ Public MustInherit Class FormTest
         Return id
     End Function
 
+    ''' <summary>The next reservoir stored gets this Reservoir_ID, as after others were removed.</summary>
+    Protected Shared Sub NumberReservoirsFrom(ByVal id As Integer)
+        Using connection = FY3TableAdapter.OpenConnection(),
+            command As New Mono.Data.Sqlite.SqliteCommand("INSERT INTO sqlite_sequence (name, seq) VALUES ('tblMainReservoirTable', @p0)", connection)
+            command.Parameters.AddWithValue("@p0", id - 1)
+            command.ExecuteNonQuery()
+        End Using
+    End Sub
+
     ''' <summary>How many rows of the table hold this value in the column.</summary>
     Protected Shared Function Count(ByVal table As String, ByVal column As String, ByVal value As Object) As Integer
         Using connection = FY3TableAdapter.OpenConnection(),

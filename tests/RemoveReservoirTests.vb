@@ -42,6 +42,23 @@ Public Class RemoveReservoirTests
     End Sub
 
     <Test>
+    Public Sub DeleteTakesTheReservoirShownAndDoesNothingWhenNoneIsLeft()
+        AddSupplier(1, "Pair Water")
+        Dim first As Integer = AddReservoir("First", 1, 100, 1, days:=3)
+        Dim second As Integer = AddReservoir("Second", 1, 100, 1, days:=3)
+        Dim menu As frmSelectAnalysis = Global.FirmYield3.My.MyProject.Forms.frmSelectAnalysis
+        menu.Show()
+        For Each resID As Integer In {first, second, 0}
+            menu.Button5.PerformClick()
+            Dim form As frmDeleteReservoir = Shown(Of frmDeleteReservoir)()
+            form.btnDelete.PerformClick()
+            Assert.AreEqual(resID = 0, form.Visible)
+            Assert.AreEqual(0, Rows(resID))
+        Next
+        Assert.AreEqual(0, Count("tblPublicWaterSuppliers", "1", 1))
+    End Sub
+
+    <Test>
     Public Sub CancelDeletesNothing()
         AddSupplier(2, "Lone Water")
         Dim lone As Integer = AddReservoir("Lone", 2, 100, 1, days:=3)

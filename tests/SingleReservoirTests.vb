@@ -20,6 +20,19 @@ Public Class SingleReservoirTests
     End Function
 
     <Test>
+    Public Sub ContinueNeedsAReservoir()
+        Dim menu As frmSelectAnalysis = Global.FirmYield3.My.MyProject.Forms.frmSelectAnalysis
+        menu.Show()
+        menu.Button1.PerformClick()
+        Dim choose As frmSingleAnalysis = Shown(Of frmSingleAnalysis)()
+        choose.cboSupplier.Text = "Nobody"
+        choose.Button3.PerformClick()
+        CollectionAssert.AreEqual({"Please choose a reservoir"}, Messages)
+        Assert.IsTrue(choose.Visible)
+        CollectionAssert.IsEmpty(Application.OpenForms.OfType(Of frmReservoirInfo)())
+    End Sub
+
+    <Test>
     Public Sub ChoosingAReservoirShowsItsDataSupplierMonthsAndTables()
         AddSupplier(1, "A Water", "Amherst")
         AddSupplier(2, "B Water")
@@ -95,6 +108,7 @@ Public Class SingleReservoirTests
     Public Sub ExportsWriteTheHeaderAndALinePerDayOrContour()
         AddSupplier(1, "A Water")
         AddReservoir("Alpha", 1, 100, 2.5, area:=0.2)
+        AddReservoir("Short", 1, 100, 1.5, days:=5)
         Dim info As frmReservoirInfo = OpenInfo("A Water", Messages)
         Dim flow As String = Path.Combine(Folder, "flow.txt")
         Dim climate As String = Path.Combine(Folder, "climate.txt")
@@ -117,6 +131,21 @@ Public Class SingleReservoirTests
         Assert.AreEqual(CStr(FirstDay.AddDays(1)) & ",0,0", lines(2))
         CollectionAssert.AreEqual({"elevation(ft), lake volume(Mgal), surface area (sq mi), perimeter in contact with sand and gravel (ft)",
                                    "100,0,0,1000,", "110,50,0.1,1000,", "120,100,0.2,1000,"}, File.ReadAllLines(bathy))
+
+        ' A shorter daily record is exported as it is.
+        info.Button6.PerformClick()
+        Dim choose As frmSingleAnalysis = Shown(Of frmSingleAnalysis)()
+        choose.cboSupplier.SelectedItem = "A Water"
+        choose.cboReservoir.SelectedIndex = choose.cboReservoir.FindStringExact("Short")
+        choose.Button3.PerformClick()
+        info = Shown(Of frmReservoirInfo)()
+        Answers.Enqueue(flow)
+        info.btnExportQ.PerformClick()
+        Answers.Enqueue(climate)
+        info.btnExportClimate.PerformClick()
+        Assert.AreEqual(CStr(FirstDay.AddDays(4)) & ",1.5", File.ReadAllLines(flow).Last())
+        Assert.AreEqual(6, File.ReadAllLines(climate).Length)
+        CollectionAssert.IsEmpty(Messages)
     End Sub
 
     <Test>

@@ -17,6 +17,15 @@ Public Class SystemTests
         Return Shown(Of frmSeriesAnalysis)()
     End Function
 
+    ''' <summary>The system screen of A Water, whose reservoirs have these names and no daily record.</summary>
+    Private Function OpenSystemOf(ParamArray names() As String) As frmSeriesAnalysis
+        AddSupplier(1, "A Water")
+        For Each name As String In names
+            AddReservoir(name, 1, 100, 1, days:=0)
+        Next
+        Return OpenSystem()
+    End Function
+
     ''' <summary>Fills row n: its reservoir, its connection and its feeders, adding the row first when it is new.</summary>
     Private Shared Sub EnterRow(ByVal form As frmSeriesAnalysis, ByVal n As Integer, ByVal reservoir As String, ByVal connection As String,
                                 ParamArray feeders() As String)
@@ -45,6 +54,7 @@ Public Class SystemTests
 
     <Test>
     Public Sub GravityFeederPassesItsYieldToTheTerminalReservoir()
+        NumberReservoirsFrom(101)
         Dim form As frmSeriesAnalysis = UpAndDown()
         CollectionAssert.AreEqual({"Up", "Down", "None"}, form.cboResName1.Items)
         form.chkExport.Checked = True
@@ -99,6 +109,32 @@ Public Class SystemTests
     End Sub
 
     <Test>
+    Public Sub FactorAndReleaseScreensAreBuiltAgainForChangedRows()
+        Dim form As frmSeriesAnalysis = OpenSystemOf("Up", "Down", "Mid")
+        EnterRow(form, 1, "Up", "By Gravity")
+        EnterRow(form, 2, "Down", "Terminal Reservoir", "Up")
+        Dim lastNames As New List(Of String)
+        Dim open = Sub()
+                       For Each button As Button In {form.btnEditPUF, form.btnReleases}
+                           Dialogs.Enqueue(Sub(dialog)
+                                               lastNames.Add(dialog.Controls("lblRes" & form.txtResCount.Text).Text)
+                                               CType(dialog.Controls("btnContinue"), Button).PerformClick()
+                                           End Sub)
+                           button.PerformClick()
+                       Next
+                   End Sub
+        open()
+        EnterRow(form, 2, "Mid", "Terminal Reservoir", "Up")
+        open()
+        EnterRow(form, 2, "Mid", "By Gravity", "Up")
+        EnterRow(form, 3, "Down", "Terminal Reservoir", "Mid")
+        open()
+        CollectionAssert.AreEqual({"Down", "Down", "Mid", "Mid", "Down", "Down"}, lastNames)
+        CollectionAssert.IsEmpty(Messages)
+        CollectionAssert.IsEmpty(Dialogs)
+    End Sub
+
+    <Test>
     Public Sub RowsAreAddedRemovedAndCleared()
         Dim form As frmSeriesAnalysis = UpAndDown()
         form.btnAddRes.PerformClick()
@@ -118,13 +154,13 @@ Public Class SystemTests
 
     <Test>
     Public Sub SystemChecksShowTheirMessages()
-        AddSupplier(1, "A Water")
-        For Each name As String In {"A", "B", "C"}
-            AddReservoir(name, 1, 100, 1, days:=0)
-        Next
-        Dim form As frmSeriesAnalysis = OpenSystem()
+        Dim form As frmSeriesAnalysis = OpenSystemOf("A", "B", "C")
         Estimate(form)
         EnterRow(form, 1, "A", "By Pump")
+        form.txtPctStorage.Text = ""
+        form.txtPctStorage1.Text = "x"
+        Estimate(form)
+        form.txtPctStorage1.Text = "0"
         form.txtPumpCap1.Text = "x"
         Estimate(form)
         form.txtPumpCap1.Text = "700"
@@ -136,6 +172,7 @@ Public Class SystemTests
         EnterRow(form, 3, "C", "Terminal Reservoir", "A", "B")
         Estimate(form)
         CollectionAssert.AreEqual({"Please select a reservoir name for each system entry",
+            "Non-numeric value entered for demand reduction strategy.  Please try again",
             "Non-numeric pump capacity entered.  Please try again.",
             "A is listed twice in this system.  Please remove one instance of this reservoir to continue",
             "No terminal reservoir is specified.  Please try again.",
