@@ -2,7 +2,7 @@ Option Strict Off
 Option Explicit On
 
 'The row change delegates of the twelve tables and the event argument classes that
-'FY3DataDataSet.12.Designer.vb does not hold.
+'FY3DataDataSet.TempRowsChangeEvents.Designer.vb does not hold.
 Partial Public Class FY3DataDataSet
 
     Public Delegate Sub tblBathyHpsoInterpRowChangeEventHandler(ByVal sender As Object, ByVal e As tblBathyHpsoInterpRowChangeEvent)

@@ -104,4 +104,6 @@ Partial Class frmSeriesAnalysis
     Friend WithEvents lblSysFY As System.Windows.Forms.Label
     Friend WithEvents txtPUFchanged As System.Windows.Forms.TextBox
     Friend WithEvents txtReleasesChanged As System.Windows.Forms.TextBox
+    Public WithEvents cboResName1 As System.Windows.Forms.ComboBox
+    Public WithEvents TabControl1 As System.Windows.Forms.TabControl
 End Class

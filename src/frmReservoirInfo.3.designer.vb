@@ -1,4 +1,0 @@
-Partial Class frmReservoirInfo
-    Inherits System.Windows.Forms.Form
-
-End Class
