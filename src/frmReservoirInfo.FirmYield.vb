@@ -255,13 +255,13 @@ Partial Public Class frmReservoirInfo
 
         'pull climate data (P,E) from the database and assign the daily demand pattern,
         'withdrawals by other users and releases of each day
-        Dim PrecipArr(), EvapArr(), netinArr(), withArr(), relArr(), releaseArr() As Double
-        Dim outstring() As String
+        Dim PrecipArr(), EvapArr(), netinArr(), withArr(), otherwdArr(), releaseArr() As Double
+        Dim SimDate() As String
         Dim Tarray As DataTable
 
         'initialize array sizes
-        ReDim PrecipArr(16072), EvapArr(16072), outstring(16072), netinArr(16072), _
-            withArr(16072), relArr(16072), releaseArr(16072)
+        ReDim PrecipArr(16072), EvapArr(16072), SimDate(16072), netinArr(16072), _
+            withArr(16072), otherwdArr(16072), releaseArr(16072)
 
         'fetch climate data from database query and save in array
         Me.TblDailyClimateTableAdapter.FillByResID(Me.FY3DataDataSet.tblDailyClimate, resID)
@@ -272,7 +272,7 @@ Partial Public Class frmReservoirInfo
         Dim j As Integer = 0
         Do
             Try
-                outstring(j) = Tarray.Rows(j).Item("Date")
+                SimDate(j) = Tarray.Rows(j).Item("Date")
                 ' Precipitation and evaporation use the same factor, so netinArr is net depth
                 ' in consistent units. The Date column must parse with CDate under the current
                 ' culture.
@@ -285,11 +285,11 @@ Partial Public Class frmReservoirInfo
                 Exit Sub
             End Try
             'assign the monthly peak usage factor, withdrawals and releases to the day
-            withArr(j) = PUF(Month(CDate(outstring(j))))
+            withArr(j) = PUF(Month(CDate(SimDate(j))))
             ' The other-user withdrawal entered for a month is spread evenly over the days of
             ' that month. Releases below are used as entered, per day.
-            relArr(j) = dayswd(Month(CDate(outstring(j)))) / Myfunctions.daysinmonth(Month(CDate(outstring(j))))
-            releaseArr(j) = daysrelease(Month(CDate(outstring(j))))
+            otherwdArr(j) = dayswd(Month(CDate(SimDate(j)))) / Myfunctions.daysinmonth(Month(CDate(SimDate(j))))
+            releaseArr(j) = daysrelease(Month(CDate(SimDate(j))))
             j = j + 1
         Loop While j <= 16070
 
@@ -367,14 +367,12 @@ Partial Public Class frmReservoirInfo
         Dim TR, storage, WidthA, B As Double
         If txtTransmissivity.Text Is Nothing Then
             If chkHasGroundwater.Checked Then
-                Dim q1 As DialogResult
-                q1 = MessageBox.Show("Please enter a valid transmissivity value")
+                MessageBox.Show("Please enter a valid transmissivity value")
                 Exit Sub
             End If
         Else : TR = Convert.ToDouble(txtTransmissivity.Text)
-            Dim q1 As DialogResult
             If TR < 0 Then
-                q1 = MessageBox.Show("Please enter a valid transmissivity value")
+                MessageBox.Show("Please enter a valid transmissivity value")
                 Exit Sub
             End If
         End If
@@ -388,7 +386,7 @@ Partial Public Class frmReservoirInfo
 
         ' Decay rate of the groundwater response, per day. It is used only when groundwater is
         ' checked.
-        B = (9.869604401089358 * TR) _
+        B = (Math.PI ^ 2 * TR) _
          / (4 * WidthA ^ 2 * storage) '1/day
 
 
@@ -420,58 +418,57 @@ Partial Public Class frmReservoirInfo
             Loop While z <= 16070
         End If
 
-        Dim areabot(), landarea(), dwLocal(), groundLocal(), relLocal(), diffrel(), elevend() As Double
-        ReDim areabot(20000), landarea(20000), dwLocal(20000), groundLocal(20000), relLocal(20000), _
+        Dim areabot(), landarea(), dwLocal(), inflowLocal(), demand(), diffrel(), elevend() As Double
+        ReDim areabot(20000), landarea(20000), dwLocal(20000), inflowLocal(20000), demand(20000), _
             diffrel(20000), elevend(20000)
 
-        Dim interflow As Double = 10000
-        Dim unctr(), maxdraw(), QinCalcArr() As Double
-        ReDim unctr(20000), maxdraw(20000), QinCalcArr(20000)
+        Dim unctr(), DayFailed(), LevelChange() As Double
+        ReDim unctr(20000), DayFailed(20000), LevelChange(20000)
         ' Search steps from coarse to fine. Index 0 is unused and index 9 (0) exists only so
-        ' that increment(energycount + 1) stays in range when energycount is 8.
+        ' that increment(StepIndex + 1) stays in range when StepIndex is 8.
         Dim increment() As Double = {Nothing, 5, 1, 0.5, 0.1, 0.05, 0.01, 0.005, 0.001, 0}
-        Dim defSpill() As Double
-        ReDim defSpill(16071)
+        Dim supplied() As Double
+        ReDim supplied(16071)
         ' From here on, DA includes the area of the last bathymetry row. Land area is this
         ' total minus the day's water surface. For example, 10 + 1 - 0.6 = 10.4.
         DA = DA + areaArr(fcount - 1)
 
         'local variables of the daily water balance
-        Dim BugMaxStor, ddraw, ddraw1, tval, tvala, tvald, ra, ra1, rad, expua, expuaplus1, expfactor, Xs1 As Double
-        Dim Qbal, QPass, elev2, elev3, eta0, eta1, eta2, ywellsum, ywellsum2, wellpf, SE_Qbal, AcWat, winter As Double
+        Dim StartStorage, ddraw, ddraw1, tval, tvala, tvald, ra, ra1, rad, expua, expuaplus1, expfactor, Xs1 As Double
+        Dim Qbal, QPass, elev2, elev3, eta0, eta1, eta2, ywellsum, ywellsum2, wellpf, AcWat, winter As Double
         Dim dwrel, iter, cy As Integer
-        Dim YieldMin, BugMax, YieldTest As Double
+        Dim YieldTop, TrialYield, BestYield As Double
 
-        ' Search over test yields. It starts at 5 with step 1 (energycount 2) and ends after
-        ' step 0.001 (energycount 8).
+        ' Search over test yields. It starts at 5 with step 1 (StepIndex 2) and ends after
+        ' step 0.001 (StepIndex 8).
         Progressbar1.Value = 10
         ToolStripStatusLabel1.Text = "Calculating firm yield"
         Application.DoEvents()
 
         'do analysis at each test yield individually since groundwater varies as a function of storage
-        YieldMin = 5
-        ' BugMax is the yield under test. YieldTest is the highest yield that has passed so
+        YieldTop = 5
+        ' TrialYield is the yield under test. BestYield is the highest yield that has passed so
         ' far and starts at 0.
-        BugMax = YieldMin
-        YieldTest = 0
+        TrialYield = YieldTop
+        BestYield = 0
         ' Example: 5 passes, so the step becomes 5 and 9 is tested. 9 passes and 13 fails,
         ' then 12 fails and 11 passes. The search then tries 11.5, then 11.4 down to 11.0, and
         ' so on down to step 0.001.
-        Dim energycount As Integer = 2
-        Dim dec_bug As Boolean
+        Dim StepIndex As Integer = 2
+        Dim Sustained As Boolean
         Dim nday As Integer
         Do
-            dec_bug = False
+            Sustained = False
 
-            Do While Not dec_bug
+            Do While Not Sustained
                 nday = 0
                 For cy = 0 To 16070
                     If cy = 0 Then
                         ' Day 0 starts from full volume. Every later day starts from the
                         ' previous day's end storage.
-                        BugMaxStor = maxcap
+                        StartStorage = maxcap
                     Else
-                        BugMaxStor = conarr(cy - 1)
+                        StartStorage = conarr(cy - 1)
                     End If
 
                     ' The time step is one day.
@@ -493,7 +490,7 @@ Partial Public Class frmReservoirInfo
                                 End If
                                 'calc u*e and u*e+1 as part of the ddraw equation
                                 tval = B * (cy - ct3)
-                                ' Each past day's elevation change (QinCalcArr) is weighted by
+                                ' Each past day's elevation change (LevelChange) is weighted by
                                 ' the drop in the response between lags (cy-ct3) and
                                 ' (cy-ct3+1).
                                 ra = Myfunctions.CalcTaylor(tval)
@@ -503,13 +500,13 @@ Partial Public Class frmReservoirInfo
                                 ra1 = Myfunctions.CalcTaylor(tvala)
                                 expuaplus1 = 0.8105694691387022 * ra1
                                 'now calc ddraw(0)-ddraw(1)
-                                ddraw1 = -QinCalcArr(ct3) * WidthA * storage * (expua - expuaplus1)
+                                ddraw1 = -LevelChange(ct3) * WidthA * storage * (expua - expuaplus1)
                                 'accumulate values
                                 ddraw = ddraw + ddraw1
                             Next
 
                             'now calc Ga(t) = ddraw* DW*DL
-                            Xs1 = Myfunctions.Interp(volArr, Perim, fcount, BugMaxStor) 'perimeter
+                            Xs1 = Myfunctions.Interp(volArr, Perim, fcount, StartStorage) 'perimeter
                             ' The summed response is scaled by the shoreline length at the
                             ' day's starting storage.
                             GAsum(cy) = ddraw * dwrel * Xs1 * 7.481 / 10 ^ 6
@@ -527,7 +524,7 @@ Partial Public Class frmReservoirInfo
                         ' land and net precipitation adds nothing.
                         areabot(cy) = 0
                     Else
-                        areabot(cy) = Myfunctions.Interp(volArr, areaArr, fcount, BugMaxStor)
+                        areabot(cy) = Myfunctions.Interp(volArr, areaArr, fcount, StartStorage)
                     End If
 
                     ' Land area shrinks as the water surface grows, so inflow and surface
@@ -537,30 +534,30 @@ Partial Public Class frmReservoirInfo
                     'net precipitation on the reservoir and streamflow from the rest of the drainage area
                     dwLocal(cy) = netinArr(cy) * areabot(cy) * 1101117.147743
                     ' Inflow comes from the per-area streamflow rate times today's land area.
-                    groundLocal(cy) = Qarr(cy) * landarea(cy) * 1101117.14743
+                    inflowLocal(cy) = Qarr(cy) * landarea(cy) * 1101117.14743
 
                     'adjust summer withdrawals
-                    relLocal(cy) = BugMax * withArr(cy)
+                    demand(cy) = TrialYield * withArr(cy)
                     ' Demand cuts apply only from the second day and only in months 6 to 9.
                     ' They use the previous day's usable storage (above deadstor).
                     If cy > 0 Then
-                        If Month(CDate(outstring(cy))) < 10 And Month(CDate(outstring(cy))) > 5 Then
+                        If Month(CDate(SimDate(cy))) < 10 And Month(CDate(SimDate(cy))) > 5 Then
                             ' The lowest threshold is tested first so the deepest cut wins.
                             ' For example, capacity 1000, level 3 at 0.2 and cut 0.3 reduce a
                             ' demand of 6 to 4.2 when usable storage is under 200.
                             If conarr(cy - 1) - deadstor < pctstorage2 * capacity Then
-                                relLocal(cy) = relLocal(cy) - relLocal(cy) * demandreduction2
+                                demand(cy) = demand(cy) - demand(cy) * demandreduction2
                             ElseIf conarr(cy - 1) - deadstor < pctstorage1 * capacity Then
-                                relLocal(cy) = relLocal(cy) - relLocal(cy) * demandreduction1
+                                demand(cy) = demand(cy) - demand(cy) * demandreduction1
                             ElseIf conarr(cy - 1) - deadstor < pctstorage * capacity Then
-                                relLocal(cy) = relLocal(cy) - relLocal(cy) * demandreduction
+                                demand(cy) = demand(cy) - demand(cy) * demandreduction
                             End If
                         End If
                     End If
 
                     ' Water on hand before the yield is taken: starting storage plus inflows
                     ' and groundwater, minus other users and required releases.
-                    Qbal = dwLocal(cy) + groundLocal(cy) + BugMaxStor - relArr(cy) _
+                    Qbal = dwLocal(cy) + inflowLocal(cy) + StartStorage - otherwdArr(cy) _
                         - releaseArr(cy) + GAsum(cy)
 
                     'add winter contributions for Dillsburg
@@ -575,9 +572,8 @@ Partial Public Class frmReservoirInfo
 
                         If winter > 3 Then
                             winter = 3
-                        Else : winter = winter
                         End If
-                        If Month(CDate(outstring(cy))) > 2 And Month(CDate(outstring(cy))) < 6 Then
+                        If Month(CDate(SimDate(cy))) > 2 And Month(CDate(SimDate(cy))) < 6 Then
                             Qbal = Qbal + winter
                         End If
                     End If
@@ -587,16 +583,16 @@ Partial Public Class frmReservoirInfo
                         ' Delivered yield is limited to water above dead storage. For example,
                         ' Qbal 250, deadstor 200 and demand 80 deliver 50; with Qbal below
                         ' deadstor nothing is delivered.
-                        defSpill(cy) = 0
+                        supplied(cy) = 0
                     Else
-                        If Qbal - relLocal(cy) < deadstor Then
-                            defSpill(cy) = Qbal - deadstor
+                        If Qbal - demand(cy) < deadstor Then
+                            supplied(cy) = Qbal - deadstor
                         Else
-                            defSpill(cy) = relLocal(cy)
+                            supplied(cy) = demand(cy)
                         End If
                     End If
 
-                    Qbal = Qbal - defSpill(cy)
+                    Qbal = Qbal - supplied(cy)
 
                     'now find next day's storage
                     If chkHasGroundwater.Checked Then
@@ -607,7 +603,7 @@ Partial Public Class frmReservoirInfo
                         rad = Myfunctions.CalcTaylor(tvald)
                         expfactor = 1 - 0.8105694691387022 * rad
                         'calc water surface elevation at beginning and end of period
-                        elev2 = Myfunctions.Interp(volArr, elevArr, fcount, BugMaxStor)
+                        elev2 = Myfunctions.Interp(volArr, elevArr, fcount, StartStorage)
                         ' Storage is clamped to 0 to maxcap before converting it to elevation.
                         If Qbal <= 0 Then
                             elev3 = Myfunctions.Interp(volArr, elevArr, fcount, 0)
@@ -623,7 +619,6 @@ Partial Public Class frmReservoirInfo
                         QPass = Qbal
                         iter = 0
                         eta1 = eta0
-                        SE_Qbal = 0
 
                         ' Stops when two successive estimates of the elevation change differ
                         ' by under 0.001.
@@ -643,13 +638,13 @@ Partial Public Class frmReservoirInfo
                                 ' Positive groundwater inflow first makes up any shortfall in
                                 ' the day's delivery. Only what is left changes storage.
                                 If ywellsum > 0 Then
-                                    If defSpill(cy) < relLocal(cy) Then
-                                        If ywellsum < relLocal(cy) - defSpill(cy) Then
-                                            defSpill(cy) = defSpill(cy) + ywellsum
+                                    If supplied(cy) < demand(cy) Then
+                                        If ywellsum < demand(cy) - supplied(cy) Then
+                                            supplied(cy) = supplied(cy) + ywellsum
                                             QPass = Qbal
                                         Else
-                                            AcWat = relLocal(cy) - defSpill(cy)
-                                            defSpill(cy) = relLocal(cy)
+                                            AcWat = demand(cy) - supplied(cy)
+                                            supplied(cy) = demand(cy)
                                             QPass = Qbal + AcWat
                                         End If
                                     Else
@@ -689,53 +684,53 @@ Partial Public Class frmReservoirInfo
                         If QPass > maxcap Then
                             unctr(cy) = QPass - maxcap
                             conarr(cy) = maxcap
-                            maxdraw(cy) = 0
-                            dec_bug = True
+                            DayFailed(cy) = 0
+                            Sustained = True
                         ElseIf QPass <= 0 Then
                             ' Empty, at or below dead storage, or short on delivery each
                             ' counts as one failure day. nday counts failure days over the
                             ' whole run, not consecutive ones.
                             unctr(cy) = 0
                             conarr(cy) = 0
-                            maxdraw(cy) = 1
+                            DayFailed(cy) = 1
                             nday = nday + 1
                             ' More failure days than the allowance ends this run early with
-                            ' dec_bug False, meaning the tested yield fails.
+                            ' Sustained False, meaning the tested yield fails.
                             If nday > fdays Then
-                                dec_bug = False
+                                Sustained = False
                                 Exit For
                             End If
                         ElseIf QPass <= deadstor Then
                             unctr(cy) = 0
                             conarr(cy) = QPass
-                            maxdraw(cy) = 1
+                            DayFailed(cy) = 1
                             nday = nday + 1
                             If nday > fdays Then
-                                dec_bug = False
+                                Sustained = False
                                 Exit For
                             End If
-                        ElseIf defSpill(cy) < relLocal(cy) Then
-                            ' dec_bug is set True on each fully met day. A failure day within
+                        ElseIf supplied(cy) < demand(cy) Then
+                            ' Sustained is set True on each fully met day. A failure day within
                             ' the allowance leaves it unchanged.
                             unctr(cy) = 0
                             conarr(cy) = QPass
-                            maxdraw(cy) = 1
+                            DayFailed(cy) = 1
                             nday = nday + 1
                             If nday > fdays Then
-                                dec_bug = False
+                                Sustained = False
                                 Exit For
                             End If
                         Else : unctr(cy) = 0
                             conarr(cy) = QPass
-                            maxdraw(cy) = 0
-                            dec_bug = True
+                            DayFailed(cy) = 0
+                            Sustained = True
                         End If
 
                         'elevation at the end of the day and change in elevation during the day
                         elevend(cy) = Myfunctions.Interp(volArr, elevArr, fcount, conarr(cy))
                         ' The day's elevation change feeds the groundwater term of all later
                         ' days.
-                        QinCalcArr(cy) = elevend(cy) - Myfunctions.Interp(volArr, elevArr, fcount, BugMaxStor)
+                        LevelChange(cy) = elevend(cy) - Myfunctions.Interp(volArr, elevArr, fcount, StartStorage)
 
                     Else
                         'case when no groundwater is present
@@ -744,79 +739,79 @@ Partial Public Class frmReservoirInfo
                             ' directly.
                             unctr(cy) = Qbal - maxcap
                             conarr(cy) = maxcap
-                            maxdraw(cy) = 0
-                            dec_bug = True
+                            DayFailed(cy) = 0
+                            Sustained = True
                         ElseIf Qbal <= 0 Then
                             unctr(cy) = 0
                             conarr(cy) = 0
-                            maxdraw(cy) = 1
+                            DayFailed(cy) = 1
                             nday = nday + 1
                             If nday > fdays Then
-                                dec_bug = False
+                                Sustained = False
                                 Exit For
                             End If
                         ElseIf Qbal <= deadstor Then
                             unctr(cy) = 0
                             conarr(cy) = Qbal
-                            maxdraw(cy) = 1
+                            DayFailed(cy) = 1
                             nday = nday + 1
                             If nday > fdays Then
-                                dec_bug = False
+                                Sustained = False
                                 Exit For
                             End If
-                        ElseIf defSpill(cy) < relLocal(cy) Then
+                        ElseIf supplied(cy) < demand(cy) Then
                             unctr(cy) = 0
                             conarr(cy) = Qbal
-                            maxdraw(cy) = 1
+                            DayFailed(cy) = 1
                             nday = nday + 1
                             If nday > fdays Then
-                                dec_bug = False
+                                Sustained = False
                                 Exit For
                             End If
                         Else : unctr(cy) = 0
                             conarr(cy) = Qbal
-                            maxdraw(cy) = 0
-                            dec_bug = True
+                            DayFailed(cy) = 0
+                            Sustained = True
                         End If
 
                     End If
                 Next cy
 
                 'keep the last successful yield
-                If dec_bug = True Then
-                    ' A run that ends with dec_bug True records this yield as the best so far.
-                    YieldTest = BugMax
-                    ' While climbing at step 5, a pass at or above YieldMin ends this step
+                If Sustained = True Then
+                    ' A run that ends with Sustained True records this yield as the best so far.
+                    BestYield = TrialYield
+                    ' While climbing at step 5, a pass at or above YieldTop ends this step
                     ' level right away.
-                    If BugMax >= YieldMin Then
+                    If TrialYield >= YieldTop Then
                         Exit Do
                     End If
                 End If
 
                 'step the tested yield down after a failure
-                If dec_bug = False Then
+                If Sustained = False Then
                     ' After a failure, the next lower yield at the current step is tested.
                     ' Rounding to 3 decimals keeps values like 11.3 exact after repeated
                     ' subtraction.
-                    BugMax = BugMax - increment(energycount)
-                    BugMax = Math.Round(BugMax, 3)
+                    TrialYield = TrialYield - increment(StepIndex)
+                    TrialYield = Math.Round(TrialYield, 3)
                 End If
 
                 ' The search never goes below the last passing yield. Reaching it closes this
                 ' step level with that yield.
-                If BugMax <= YieldTest Then
-                    BugMax = YieldTest
-                    dec_bug = True
+                If TrialYield <= BestYield Then
+                    TrialYield = BestYield
+                    Sustained = True
                 End If
             Loop
 
-            If dec_bug = True Then
-                ' A pass at or above YieldMin during the step-1 phase switches to step 5 and
-                ' raises YieldMin by 4, so the search keeps climbing.
-                If energycount = 2 Then
-                    If BugMax >= YieldMin Then
-                        energycount = energycount - 1
-                        YieldMin = BugMax + increment(energycount) - increment(energycount + 1)
+            If Sustained = True Then
+                ' A pass at or above YieldTop during the step-1 phase switches to step 5 and
+                ' raises YieldTop by 4, so the search keeps climbing.
+                If StepIndex = 2 Then
+                    If TrialYield >= YieldTop Then
+                        StepIndex = StepIndex - 1
+                        YieldTop = TrialYield + increment(StepIndex) - increment(StepIndex + 1)
                         ' Offsets the +10 below so climbing does not advance the bar.
                         ProgressBar1.Value = ProgressBar1.Value - 10
                     End If
@@ -826,28 +821,28 @@ Partial Public Class frmReservoirInfo
 
             ' The next finer search starts just under the last passing yield plus the coarser
             ' step. For example, 11 + 1 - 0.5 = 11.5.
-            BugMax = BugMax + increment(energycount) - increment(energycount + 1)
-            BugMax = Math.Round(BugMax, 3)
+            TrialYield = TrialYield + increment(StepIndex) - increment(StepIndex + 1)
+            TrialYield = Math.Round(TrialYield, 3)
 
             ProgressBar1.Value = ProgressBar1.Value + 10
 
-            energycount = energycount + 1
-        Loop While energycount <= 8
+            StepIndex = StepIndex + 1
+        Loop While StepIndex <= 8
 
         'set firm yield value to the highest successful yield tested
-        Dim yfirm As Double = YieldTest
+        Dim yfirm As Double = BestYield
         'assign calculated firm yield to user interface
         txtFirmYield.Text = Math.Round(yfirm, 2)
         ' Reruns every day at the firm yield, without early exit, to fill the arrays used by
         ' the statistics and the export. It must stay in step with the search loop above.
-        BugMax = yfirm
+        TrialYield = yfirm
 
         'run the model with the firm yield
         For cy = 0 To 16070
             If cy = 0 Then
-                BugMaxStor = maxcap
+                StartStorage = maxcap
             Else
-                BugMaxStor = conarr(cy - 1)
+                StartStorage = conarr(cy - 1)
             End If
 
             dwrel = 1
@@ -872,13 +867,13 @@ Partial Public Class frmReservoirInfo
                         ra1 = Myfunctions.CalcTaylor(tvala)
                         expuaplus1 = 0.8105694691387022 * ra1
                         'now calc ddraw(0)-ddraw(1)
-                        ddraw1 = -QinCalcArr(ct3) * WidthA * storage * (expua - expuaplus1)
+                        ddraw1 = -LevelChange(ct3) * WidthA * storage * (expua - expuaplus1)
                         'accumulate values
                         ddraw = ddraw + ddraw1
                     Next
 
                     'now calc Ga(t) = ddraw* DW*DL
-                    Xs1 = Myfunctions.Interp(volArr, Perim, fcount, BugMaxStor) 'perimeter
+                    Xs1 = Myfunctions.Interp(volArr, Perim, fcount, StartStorage) 'perimeter
                     GAsum(cy) = ddraw * dwrel * Xs1 * 7.481 / 10 ^ 6
 
                 End If
@@ -890,30 +885,30 @@ Partial Public Class frmReservoirInfo
             If resID = 47 Then
                 areabot(cy) = 0
             Else
-                areabot(cy) = Myfunctions.Interp(volArr, areaArr, fcount, BugMaxStor)
+                areabot(cy) = Myfunctions.Interp(volArr, areaArr, fcount, StartStorage)
             End If
 
             landarea(cy) = DA - areabot(cy)
 
             'net precipitation on the reservoir and streamflow from the rest of the drainage area
             dwLocal(cy) = netinArr(cy) * areabot(cy) * 1101117.147743
-            groundLocal(cy) = Qarr(cy) * landarea(cy) * 1101117.14743
+            inflowLocal(cy) = Qarr(cy) * landarea(cy) * 1101117.14743
 
             'adjust summer withdrawals
-            relLocal(cy) = BugMax * withArr(cy)
+            demand(cy) = TrialYield * withArr(cy)
             If cy > 0 Then
-                If Month(CDate(outstring(cy))) < 10 And Month(CDate(outstring(cy))) > 5 Then
+                If Month(CDate(SimDate(cy))) < 10 And Month(CDate(SimDate(cy))) > 5 Then
                     If conarr(cy - 1) - deadstor < pctstorage2 * capacity Then
-                        relLocal(cy) = relLocal(cy) - relLocal(cy) * demandreduction2
+                        demand(cy) = demand(cy) - demand(cy) * demandreduction2
                     ElseIf conarr(cy - 1) - deadstor < pctstorage1 * capacity Then
-                        relLocal(cy) = relLocal(cy) - relLocal(cy) * demandreduction1
+                        demand(cy) = demand(cy) - demand(cy) * demandreduction1
                     ElseIf conarr(cy - 1) - deadstor < pctstorage * capacity Then
-                        relLocal(cy) = relLocal(cy) - relLocal(cy) * demandreduction
+                        demand(cy) = demand(cy) - demand(cy) * demandreduction
                     End If
                 End If
             End If
 
-            Qbal = dwLocal(cy) + groundLocal(cy) + BugMaxStor - relArr(cy) _
+            Qbal = dwLocal(cy) + inflowLocal(cy) + StartStorage - otherwdArr(cy) _
                 - releaseArr(cy) + GAsum(cy)
 
             'add winter contributions for Dillsburg
@@ -927,23 +922,23 @@ Partial Public Class frmReservoirInfo
                 If winter > 3 Then
                     winter = 3
                 End If
-                If Month(CDate(outstring(cy))) > 2 And Month(CDate(outstring(cy))) < 6 Then
+                If Month(CDate(SimDate(cy))) > 2 And Month(CDate(SimDate(cy))) < 6 Then
                     Qbal = Qbal + winter
                 End If
             End If
 
             'withdrawal that can be met from the available storage
             If Qbal < deadstor Then
-                defSpill(cy) = 0
+                supplied(cy) = 0
             Else
-                If Qbal - relLocal(cy) < deadstor Then
-                    defSpill(cy) = Qbal - deadstor
+                If Qbal - demand(cy) < deadstor Then
+                    supplied(cy) = Qbal - deadstor
                 Else
-                    defSpill(cy) = relLocal(cy)
+                    supplied(cy) = demand(cy)
                 End If
             End If
 
-            Qbal = Qbal - defSpill(cy)
+            Qbal = Qbal - supplied(cy)
 
             'now find next day's storage
             If chkHasGroundwater.Checked Then
@@ -951,7 +946,7 @@ Partial Public Class frmReservoirInfo
                 rad = Myfunctions.CalcTaylor(tvald)
                 expfactor = 1 - 0.8105694691387022 * rad
                 'calc water surface elevation at beginning and end of period
-                elev2 = Myfunctions.Interp(volArr, elevArr, fcount, BugMaxStor)
+                elev2 = Myfunctions.Interp(volArr, elevArr, fcount, StartStorage)
                 If Qbal <= 0 Then
                     elev3 = Myfunctions.Interp(volArr, elevArr, fcount, 0)
                 ElseIf Qbal > maxcap Then
@@ -966,7 +961,6 @@ Partial Public Class frmReservoirInfo
                 QPass = Qbal
                 iter = 0
                 eta1 = eta0
-                SE_Qbal = 0
 
                 Do Until Math.Abs(eta0 - eta2) < 0.001
                     iter = iter + 1
@@ -982,13 +976,13 @@ Partial Public Class frmReservoirInfo
                         ywellsum = Xs1 * wellpf * dwrel * 7.481 / 10 ^ 6
 
                         If ywellsum > 0 Then
-                            If defSpill(cy) < relLocal(cy) Then
-                                If ywellsum < relLocal(cy) - defSpill(cy) Then
-                                    defSpill(cy) = defSpill(cy) + ywellsum
+                            If supplied(cy) < demand(cy) Then
+                                If ywellsum < demand(cy) - supplied(cy) Then
+                                    supplied(cy) = supplied(cy) + ywellsum
                                     QPass = Qbal
                                 Else
-                                    AcWat = relLocal(cy) - defSpill(cy)
-                                    defSpill(cy) = relLocal(cy)
+                                    AcWat = demand(cy) - supplied(cy)
+                                    supplied(cy) = demand(cy)
                                     QPass = Qbal + AcWat
                                 End If
                             Else
@@ -1024,48 +1018,48 @@ Partial Public Class frmReservoirInfo
                 If QPass > maxcap Then
                     unctr(cy) = QPass - maxcap
                     conarr(cy) = maxcap
-                    maxdraw(cy) = 0
+                    DayFailed(cy) = 0
                 ElseIf QPass <= 0 Then
                     unctr(cy) = 0
                     conarr(cy) = 0
-                    maxdraw(cy) = 1
+                    DayFailed(cy) = 1
                 ElseIf QPass <= deadstor Then
                     unctr(cy) = 0
                     conarr(cy) = QPass
-                    maxdraw(cy) = 1
-                ElseIf defSpill(cy) < relLocal(cy) Then
+                    DayFailed(cy) = 1
+                ElseIf supplied(cy) < demand(cy) Then
                     unctr(cy) = 0
                     conarr(cy) = QPass
-                    maxdraw(cy) = 1
+                    DayFailed(cy) = 1
                 Else : unctr(cy) = 0
                     conarr(cy) = QPass
-                    maxdraw(cy) = 0
+                    DayFailed(cy) = 0
                 End If
 
                 'elevation at the end of the day and change in elevation during the day
                 elevend(cy) = Myfunctions.Interp(volArr, elevArr, fcount, conarr(cy))
-                QinCalcArr(cy) = elevend(cy) - Myfunctions.Interp(volArr, elevArr, fcount, BugMaxStor)
+                LevelChange(cy) = elevend(cy) - Myfunctions.Interp(volArr, elevArr, fcount, StartStorage)
             Else
                 'case when no groundwater is present
                 If Qbal > maxcap Then
                     unctr(cy) = Qbal - maxcap
                     conarr(cy) = maxcap
-                    maxdraw(cy) = 0
+                    DayFailed(cy) = 0
                 ElseIf Qbal <= 0 Then
                     unctr(cy) = 0
                     conarr(cy) = 0
-                    maxdraw(cy) = 1
+                    DayFailed(cy) = 1
                 ElseIf Qbal <= deadstor Then
                     unctr(cy) = 0
                     conarr(cy) = Qbal
-                    maxdraw(cy) = 1
-                ElseIf defSpill(cy) < relLocal(cy) Then
+                    DayFailed(cy) = 1
+                ElseIf supplied(cy) < demand(cy) Then
                     unctr(cy) = 0
                     conarr(cy) = Qbal
-                    maxdraw(cy) = 1
+                    DayFailed(cy) = 1
                 Else : unctr(cy) = 0
                     conarr(cy) = Qbal
-                    maxdraw(cy) = 0
+                    DayFailed(cy) = 0
                 End If
             End If
 
@@ -1074,17 +1068,10 @@ Partial Public Class frmReservoirInfo
         ProgressBar1.Value = ProgressBar1.Value + 10
 
         ' calc failure rates for fdays<> 0
-        Dim failpss As Integer
-        Dim faildur, failmag As Double
         ' Statistics are computed only when failure days are allowed; otherwise 0 is shown.
         If fdays > 0 Then
-            Dim statbase1(3) As Double
-            statbase1 = Myfunctions.failstats(relLocal, defSpill)
-
             ' Indices 1 to 3 of the returned array are read.
-            failpss = statbase1(1)
-            faildur = statbase1(2)
-            failmag = statbase1(3)
+            Dim statbase1() As Double = Myfunctions.failstats(demand, supplied)
 
             txtFailPer.Text = statbase1(1)
             txtFailDur.Text = Math.Round(statbase1(2), 2)
@@ -1098,8 +1085,7 @@ Partial Public Class frmReservoirInfo
         ProgressBar1.Visible = False
         ToolStripStatusLabel1.Text = "Ready"
 
-        Dim asker As Boolean = chkSummary.Checked
-        If asker = True Then
+        If chkSummary.Checked = True Then
             'save simulation summary to specified location
             Dim dlg As New SaveFileDialog
             dlg.Filter = "Text (comma delimited)|*.txt"
@@ -1133,11 +1119,9 @@ Partial Public Class frmReservoirInfo
                     sw.WriteLine("Reservoir drainage area (sqare miles) " & txtDA.Text)
                     sw.WriteLine("Maximum Reservoir Capacity (million gallons) " & txtCapacity.Text())
                     If chkHasGroundwater.Checked = True Then
-                        Dim gwYes As String = "Yes"
-                        sw.WriteLine("Groundwater contributions included in simulation? " & gwYes)
+                        sw.WriteLine("Groundwater contributions included in simulation? Yes")
                     Else
-                        Dim gwNo As String = "No"
-                        sw.WriteLine("Groundwater contributions included in simulation? " & gwNo)
+                        sw.WriteLine("Groundwater contributions included in simulation? No")
                     End If
                     sw.WriteLine("Transmissivity (ft/day) " & txtTransmissivity.Text)
                     sw.WriteLine("Storage Coefficient " & txtStorageCoef.Text)
@@ -1231,7 +1215,7 @@ Partial Public Class frmReservoirInfo
 
                         ' One comma-separated row per simulated day 0 to 16070. Numbers use
                         ' the current culture's formatting.
-                        Dim s As String = outstring(x) & "," & availstor & "," & defSpill(x) & "," & releaseArr(x) _
+                        Dim s As String = SimDate(x) & "," & availstor & "," & supplied(x) & "," & releaseArr(x) _
                         & "," & unctr(x)
                         sw2.WriteLine(s)
                         x = x + 1

@@ -3,7 +3,7 @@ Partial Public Class frmSeriesAnalysis
 
     ''' <summary>
     ''' Checks the system entered on the form, then works through entries 1 to ressys in list order.
-    ''' For each entry it searches for the largest daily withdrawal (Safety) the 16071-day record
+    ''' For each entry it searches for the largest daily withdrawal (TrialYield) the 16071-day record
     ''' can sustain within FailDays failure days. It then reruns that yield once to build the daily
     ''' series and stores what the entry passes downstream in DRAIN under its entry number. The
     ''' system yield shown is the last entry's yield. Any failed check shows a message and stops
@@ -129,9 +129,9 @@ Partial Public Class frmSeriesAnalysis
             ' looks at every entry.
             For r As Integer = 1 To (ressys - 1)
                 ' error trap how reservoirs are linked together
-                Dim Howified As ListBox
-                Howified = CType(Me.Controls("lstHowConnected" & r), ListBox)
-                If String.IsNullOrEmpty(Howified.SelectedItem) Then
+                Dim HowBox As ListBox
+                HowBox = CType(Me.Controls("lstHowConnected" & r), ListBox)
+                If String.IsNullOrEmpty(HowBox.SelectedItem) Then
                     MsgBox("Please indicate a water transport method for all reservoirs")
                     Exit Sub
                 End If
@@ -139,9 +139,9 @@ Partial Public Class frmSeriesAnalysis
 
             Dim term As Double
             For r As Integer = 1 To ressys
-                Dim Howified1 As ListBox
-                Howified1 = CType(Me.Controls("lstHowConnected" & r), ListBox)
-                If Howified1.SelectedItem = "Terminal Reservoir" Then
+                Dim HowBox As ListBox
+                HowBox = CType(Me.Controls("lstHowConnected" & r), ListBox)
+                If HowBox.SelectedItem = "Terminal Reservoir" Then
                     term = term + 1
                 End If
             Next
@@ -155,9 +155,9 @@ Partial Public Class frmSeriesAnalysis
             End If
 
             For r As Integer = 1 To ressys
-                Dim cboFar As ComboBox
-                cboFar = CType(Me.Controls("cboResName" & r), ComboBox)
-                If cboFar.SelectedItem = "None" Then
+                Dim ResBox As ComboBox
+                ResBox = CType(Me.Controls("cboResName" & r), ComboBox)
+                If ResBox.SelectedItem = "None" Then
                     MsgBox("No reservoir selected for reservoir " & r)
                     Exit Sub
                 End If
@@ -220,7 +220,7 @@ Partial Public Class frmSeriesAnalysis
             For r As Integer = 1 To ressys - 1
                 Dim TheRes As ComboBox
                 TheRes = CType(Me.Controls("cboresname" & r), ComboBox)
-                Dim ssstring As String = CStr(TheRes.SelectedItem)
+                Dim TheResName As String = CStr(TheRes.SelectedItem)
                 ' term is reused to count how many later entries name this reservoir as a feeder.
                 ' Water may move only from an entry to a later one.
                 term = 0
@@ -228,13 +228,13 @@ Partial Public Class frmSeriesAnalysis
                     For t As Integer = 1 To 3
                         Dim cboFeeder As ComboBox
                         cboFeeder = CType(Me.Controls("cbofeeder" & t & s), ComboBox)
-                        If cboFeeder.SelectedItem = ssstring Then
+                        If cboFeeder.SelectedItem = TheResName Then
                             term = term + 1
                         End If
                     Next
                 Next
                 If term < 1 Then
-                    MsgBox("Please indicate which reservoir receives water from " & ssstring)
+                    MsgBox("Please indicate which reservoir receives water from " & TheResName)
                     Exit Sub
                 End If
 
@@ -242,7 +242,7 @@ Partial Public Class frmSeriesAnalysis
 
             ' A feeder must appear among the entries before r. Together with the check above, this
             ' lets entries be simulated in list order with each feeder done before its receiver.
-            Dim someGood As Boolean = False
+            Dim FeederFound As Boolean = False
             ' error trap to assure that any reservoir that is a feeder reservoir for
             ' another reservoir must be entered into the model first
             For r As Integer = 2 To ressys
@@ -255,16 +255,16 @@ Partial Public Class frmSeriesAnalysis
 
                     Else
                         Dim FeedName As String = cboFeeder.SelectedItem
-                        someGood = False
+                        FeederFound = False
                         For s As Integer = 1 To r - 1
                             Dim cboResName As ComboBox
                             cboResName = CType(Me.Controls("cboResName" & s), ComboBox)
                             If cboResName.SelectedItem = FeedName Then
-                                someGood = True
+                                FeederFound = True
                             End If
 
                         Next
-                        If Not someGood Then
+                        If Not FeederFound Then
                             MsgBox(cboFeeder.SelectedItem & " must be entered into the system before it is listed as a feeder reservoir.  Please check entries and try again.")
                             Exit Sub
                         End If
@@ -288,7 +288,7 @@ Partial Public Class frmSeriesAnalysis
             Dim Feeder1(20) As Integer
             Dim Feeder2(20) As Integer
             Dim Feeder3(20) As Integer
-            Dim Pump_Safety(20) As Double ' firm yield of each reservoir
+            Dim ResFirmYield(20) As Double ' firm yield of each reservoir
             Dim AvailStorage(20000) As Double ' storage in the reservoir at the end of each day
             Dim OutflowVolume(20000) As Double ' uncontrolled spill from the reservoir
             Dim Streamflow(16072) As Double
@@ -471,7 +471,7 @@ Partial Public Class frmSeriesAnalysis
                 ' read climate data from database into arrays
                 Dim SimPrecip(16072) As Double
                 Dim SimEvap(16072) As Double
-                Dim LA(16072) As String
+                Dim SimDate(16072) As String
                 Dim PrecipMinusEvap(16072) As Double
                 Dim DailyPUF(16072) As Double
                 Dim OtherWD_Mgd(16072) As Double
@@ -483,13 +483,13 @@ Partial Public Class frmSeriesAnalysis
                     ' with CDate under the current culture, selects that month's usage factor,
                     ' other use and release.
                     For m As Integer = 0 To 16070
-                        LA(m) = CStr(Climatedt.Rows(m).Item("Date"))
+                        SimDate(m) = CStr(Climatedt.Rows(m).Item("Date"))
                         SimPrecip(m) = CDbl(Climatedt.Rows(m).Item("precip") * 1.5782828283E-07)
                         SimEvap(m) = CDbl(Climatedt.Rows(m).Item("evap") * 1.5782828283E-07)
                         PrecipMinusEvap(m) = SimPrecip(m) - SimEvap(m)
-                        DailyPUF(m) = Pufs(Month(CDate(LA(m))))
-                        OtherWD_Mgd(m) = CDbl(OtherWds(Month(CDate(LA(m)))) / daysinmonth(Month(CDate(LA(m)))))
-                        ControlledRelease_Mgd(m) = Releases(Month(CDate(LA(m))))
+                        DailyPUF(m) = Pufs(Month(CDate(SimDate(m))))
+                        OtherWD_Mgd(m) = CDbl(OtherWds(Month(CDate(SimDate(m)))) / daysinmonth(Month(CDate(SimDate(m)))))
+                        ControlledRelease_Mgd(m) = Releases(Month(CDate(SimDate(m))))
                     Next
                 Catch
                     MessageBox.Show("Error processing precipitation and climate data for " & ResGraph(r) & ".  Daily data must containt values from 10/1/1990 to 9/30/2004." & vbCrLf & "To fix this problem, delete the reservoir from the database and add it again with a full climate record.")
@@ -498,7 +498,7 @@ Partial Public Class frmSeriesAnalysis
 
                 ' get bathymetry data from database
                 Dim area_SqMi(110) As Double
-                Dim mindepth(110) As Double
+                Dim elevation(110) As Double
                 Dim volume(110) As Double
                 Dim ContactLength(110) As Double
                 ' Storage below resvolume is the inactive pool and cannot be withdrawn. Example:
@@ -511,7 +511,7 @@ Partial Public Class frmSeriesAnalysis
 
                 Try
                     For n As Integer = 0 To numpoints - 1
-                        mindepth(n) = CDbl(Areadt.Rows(n).Item("Elevation_ft"))
+                        elevation(n) = CDbl(Areadt.Rows(n).Item("Elevation_ft"))
                         volume(n) = CDbl(Areadt.Rows(n).Item("Volume_Mgal"))
                         area_SqMi(n) = CDbl(Areadt.Rows(n).Item("area_sqmi"))
                         ContactLength(n) = CDbl(Areadt.Rows(n).Item("LInContact_ft"))
@@ -553,9 +553,8 @@ Partial Public Class frmSeriesAnalysis
                 Dim UncontrolledSpill(20000) As Double
                 Dim LakeElevation(20000) As Double
                 Dim PumpedToReservoir(20000) As Double
-                Dim LargeNumber As Double = 10000
-                Dim LWTArea(20000) As Double
-                Dim AvgPumped(20000) As Double
+                Dim DayFailed(20000) As Double
+                Dim LevelChange(20000) As Double
 
                 ' Step sizes for the yield search. Multiplier(1) is used only when the window is
                 ' widened after the first step size. Multiplier(9) = 0 is used only by the final
@@ -571,31 +570,31 @@ Partial Public Class frmSeriesAnalysis
                 Multiplier(8) = 0.001
                 Multiplier(9) = 0
 
-                ' LastXgoodSafety is the top of the current search window and the first value
-                ' tried. LastMGoodSafety is the highest value that has passed so far. It starts at
+                ' YieldTop is the top of the current search window and the first value
+                ' tried. BestYield is the highest value that has passed so far. It starts at
                 ' 0, so 0 is the floor of the search.
-                Dim LastXgoodSafety As Double = 5.0
-                Dim Safety As Double = LastXgoodSafety
-                Dim LastMGoodSafety As Double = 0
+                Dim YieldTop As Double = 5.0
+                Dim TrialYield As Double = YieldTop
+                Dim BestYield As Double = 0
                 ' adjust drainage area input from the streamflow data to include the whole local drainage area affecting the reservoir
                 watershedarea = watershedarea + area_SqMi(numpoints - 1)
 
                 Dim pulse As Integer
                 Dim LWTVolume, FlowTrans, TRout, taylor, theiswelly, theiswellyplus1 As Double
-                Dim pp, ACRE, TH, TW, SpillVolume, LWTAveDepth, LWTQ, StartElevation, WaterSharePulse As Double
+                Dim pp, LastLWTQ, TH, TW, SeepageVolume, LWTAveDepth, LWTQ, StartElevation As Double
                 Dim i3 As Integer
 
-                ' xxx runs over step sizes 1, 0.5, 0.1, 0.05, 0.01, 0.005 and 0.001. The widening
+                ' StepIndex runs over step sizes 1, 0.5, 0.1, 0.05, 0.01, 0.005 and 0.001. The widening
                 ' step can restart it at 2 any number of times.
-                For xxx As Integer = 2 To 8 ' look three decimal places
+                For StepIndex As Integer = 2 To 8 ' look three decimal places
 
-                    Dim Failure As Boolean = False
+                    Dim Sustained As Boolean = False
 
-                    ' Failure = True marks a trial yield that was sustained within the allowed
-                    ' failure days; False marks one that exceeded them. The loop lowers Safety
+                    ' Sustained = True marks a trial yield that was sustained within the allowed
+                    ' failure days; False marks one that exceeded them. The loop lowers TrialYield
                     ' after each failing run. It ends on the first run that passes, or when the
                     ' value reaches the last passing one.
-                    Do Until Failure = True
+                    Do Until Sustained = True
 
                         For m As Integer = 0 To 16070
                             ' starting storage for day m
@@ -639,12 +638,12 @@ Partial Public Class frmSeriesAnalysis
                                         Dim AlphaTplus1 As Double = alpha * (m - mcount + 1)
                                         taylor = CalcTaylor(AlphaTplus1)
                                         theiswellyplus1 = 0.8105694691387022 * taylor
-                                        ' AvgPumped(mcount) holds the change in lake elevation on
+                                        ' LevelChange(mcount) holds the change in lake elevation on
                                         ' day mcount, stored once that day's storage was settled.
                                         ' Each past change is weighted by the difference in
                                         ' aquifer response between its age and its age plus one
                                         ' day.
-                                        Dim EBstep As Double = -AvgPumped(mcount) * width_of_aquifer * s_coefficient * (theiswelly - theiswellyplus1)
+                                        Dim EBstep As Double = -LevelChange(mcount) * width_of_aquifer * s_coefficient * (theiswelly - theiswellyplus1)
                                         EB = EB + EBstep
                                     Next mcount
 
@@ -666,7 +665,7 @@ Partial Public Class frmSeriesAnalysis
                             WaterInReach(m) = Streamflow(m) * LandArea(m) * 1101117.14743
 
                             ' withdrawal at the trial safety level
-                            PumpX(m) = Safety * DailyPUF(m)
+                            PumpX(m) = TrialYield * DailyPUF(m)
                             If ReservoirLinwith(r) = "By Pump" Then
                                 If PumpX(m) > pump_capacity(r) Then
                                     PumpX(m) = pump_capacity(r)
@@ -679,7 +678,7 @@ Partial Public Class frmSeriesAnalysis
                             ' pool 100 (25 %): 100 is not below 40 but is below 120, so the 20 %
                             ' cut turns 4.8 into 3.84.
                             If m > 0 Then
-                                If Month(CDate(LA(m))) < 10 And Month(CDate(LA(m))) > 5 Then
+                                If Month(CDate(SimDate(m))) < 10 And Month(CDate(SimDate(m))) > 5 Then
                                     ' in months 6 - 9 when water use is higher, implement demand management scenarios
                                     If AvailStorage(m - 1) - resvolume < PctStorageLevel2 * usable_capacity Then
                                         PumpX(m) = PumpX(m) - PumpX(m) * PctReduction2
@@ -715,34 +714,33 @@ Partial Public Class frmSeriesAnalysis
                                 pp = alpha * pulse
                                 taylor = CalcTaylor(pp)
                                 theiswelly = 1 - 0.8105694691387022 * taylor
-                                StartElevation = Interp(volume, mindepth, numpoints, LWTVolume)
+                                StartElevation = Interp(volume, elevation, numpoints, LWTVolume)
                                 If FlowTrans <= 0 Then
-                                    TW = Interp(volume, mindepth, numpoints, 0)
+                                    TW = Interp(volume, elevation, numpoints, 0)
                                 ElseIf FlowTrans > max_reservoir_volume Then
-                                    TW = Interp(volume, mindepth, numpoints, max_reservoir_volume)
+                                    TW = Interp(volume, elevation, numpoints, max_reservoir_volume)
                                 Else
-                                    TW = Interp(volume, mindepth, numpoints, FlowTrans)
+                                    TW = Interp(volume, elevation, numpoints, FlowTrans)
                                 End If
                                 LWTAveDepth = (TW - StartElevation) / pulse
-                                SpillVolume = 0
-                                ACRE = 0
+                                SeepageVolume = 0
+                                LastLWTQ = 0
                                 TH = FlowTrans
                                 i3 = 0
                                 LWTQ = LWTAveDepth
-                                WaterSharePulse = 0
                                 ' iterate on the lake level until the seepage and the level agree
-                                Do Until Math.Abs(LWTAveDepth - ACRE) < 0.001
+                                Do Until Math.Abs(LWTAveDepth - LastLWTQ) < 0.001
                                     i3 = i3 + 1
                                     If i3 < 1000 Then
                                         Dim ACPUL As Double = -LWTQ * width_of_aquifer * s_coefficient * theiswelly
-                                        Dim th3 As Double = Interp(mindepth, ContactLength, numpoints, TW)
-                                        SpillVolume = th3 * ACPUL * pulse * 7.481 / 1000000
+                                        Dim th3 As Double = Interp(elevation, ContactLength, numpoints, TW)
+                                        SeepageVolume = th3 * ACPUL * pulse * 7.481 / 1000000
 
                                         ' seepage into the lake first makes up any shortfall in withdrawals
-                                        If SpillVolume > 0 Then
+                                        If SeepageVolume > 0 Then
                                             If PumpedToReservoir(m) < PumpX(m) Then
-                                                If SpillVolume < PumpX(m) - PumpedToReservoir(m) Then
-                                                    PumpedToReservoir(m) = PumpedToReservoir(m) + SpillVolume
+                                                If SeepageVolume < PumpX(m) - PumpedToReservoir(m) Then
+                                                    PumpedToReservoir(m) = PumpedToReservoir(m) + SeepageVolume
                                                     TH = FlowTrans
                                                 Else
                                                     Dim diff1 As Double = PumpX(m) - PumpedToReservoir(m)
@@ -750,23 +748,23 @@ Partial Public Class frmSeriesAnalysis
                                                     TH = FlowTrans + diff1
                                                 End If
                                             Else
-                                                TH = FlowTrans + SpillVolume
+                                                TH = FlowTrans + SeepageVolume
                                             End If
                                         Else
-                                            TH = FlowTrans + SpillVolume
+                                            TH = FlowTrans + SeepageVolume
                                         End If
 
                                         ' Clamping applies only to the elevation lookup. TH itself
                                         ' is classified below, so water above full storage is
                                         ' still counted as spill.
                                         If TH < 0 Then
-                                            TW = Interp(volume, mindepth, numpoints, 0)
+                                            TW = Interp(volume, elevation, numpoints, 0)
                                         ElseIf TH > max_reservoir_volume Then
-                                            TW = Interp(volume, mindepth, numpoints, max_reservoir_volume)
+                                            TW = Interp(volume, elevation, numpoints, max_reservoir_volume)
                                         Else
-                                            TW = Interp(volume, mindepth, numpoints, TH)
+                                            TW = Interp(volume, elevation, numpoints, TH)
                                         End If
-                                        ACRE = LWTQ
+                                        LastLWTQ = LWTQ
                                         LWTAveDepth = (TW - StartElevation) / pulse
                                         LWTQ = LWTAveDepth
                                     Else
@@ -775,7 +773,7 @@ Partial Public Class frmSeriesAnalysis
                                     End If
                                 Loop
 
-                                SeepageTotal(m) = SpillVolume
+                                SeepageTotal(m) = SeepageVolume
                                 ' A day counts toward FailCount if storage ends at or below the
                                 ' inactive pool or the full withdrawal was not met. The trial
                                 ' fails as soon as the count exceeds FailDays.
@@ -785,52 +783,52 @@ Partial Public Class frmSeriesAnalysis
                                     OutflowVolume(m) = TH - max_reservoir_volume
                                     ' volume in the reservoir
                                     AvailStorage(m) = max_reservoir_volume
-                                    LWTArea(m) = 0
-                                    Failure = True
+                                    DayFailed(m) = 0
+                                    Sustained = True
                                 ElseIf TH <= 0 Then
                                     ' reservoir is empty
                                     OutflowVolume(m) = 0
                                     AvailStorage(m) = 0
-                                    LWTArea(m) = 1
+                                    DayFailed(m) = 1
                                     FailCount = FailCount + 1
                                     If FailCount > FailDays Then
                                         ' exceeded maximum number of allowed failure days
-                                        Failure = False
+                                        Sustained = False
                                         Exit For
                                     End If
                                 ElseIf TH <= resvolume Then
                                     ' reservoir is in the inactive pool
                                     OutflowVolume(m) = 0
                                     AvailStorage(m) = TH
-                                    LWTArea(m) = 1
+                                    DayFailed(m) = 1
                                     FailCount = FailCount + 1
                                     If FailCount > FailDays Then
-                                        Failure = False
+                                        Sustained = False
                                         Exit For
                                     End If
                                 ElseIf PumpedToReservoir(m) < PumpX(m) Then
                                     ' withdrawal could not be met in full
                                     OutflowVolume(m) = 0
                                     AvailStorage(m) = TH
-                                    LWTArea(m) = 1
+                                    DayFailed(m) = 1
                                     FailCount = FailCount + 1
                                     If FailCount > FailDays Then
-                                        Failure = False
+                                        Sustained = False
                                         Exit For
                                     End If
                                 Else
                                     ' reservoir is in the water supply pool
                                     OutflowVolume(m) = 0
                                     AvailStorage(m) = TH
-                                    LWTArea(m) = 0
-                                    Failure = True
+                                    DayFailed(m) = 0
+                                    Sustained = True
                                 End If
 
                                 ' change in lake level during the day
-                                LakeElevation(m) = Interp(volume, mindepth, numpoints, AvailStorage(m))
+                                LakeElevation(m) = Interp(volume, elevation, numpoints, AvailStorage(m))
                                 ' Stores the day's elevation change, which the seepage history sum
                                 ' reads on later days.
-                                AvgPumped(m) = LakeElevation(m) - Interp(volume, mindepth, numpoints, LWTVolume)
+                                LevelChange(m) = LakeElevation(m) - Interp(volume, elevation, numpoints, LWTVolume)
 
                             Else
                                 If FlowTrans > max_reservoir_volume Then
@@ -839,13 +837,13 @@ Partial Public Class frmSeriesAnalysis
                                     OutflowVolume(m) = FlowTrans - max_reservoir_volume
                                     ' volume in the reservoir
                                     AvailStorage(m) = max_reservoir_volume
-                                    LWTArea(m) = 0
-                                    Failure = True
+                                    DayFailed(m) = 0
+                                    Sustained = True
                                 ElseIf FlowTrans <= 0 Then
                                     ' reservoir is empty
                                     OutflowVolume(m) = 0
                                     AvailStorage(m) = 0
-                                    LWTArea(m) = 1
+                                    DayFailed(m) = 1
                                     ' Only the last entry may use failure days when storage
                                     ' reaches zero. Any earlier entry reaching zero fails the
                                     ' trial at once, whatever FailDays is.
@@ -853,34 +851,34 @@ Partial Public Class frmSeriesAnalysis
                                         FailCount = FailCount + 1
                                         If FailCount > FailDays Then
                                             ' exceeded maximum number of allowed failure days
-                                            Failure = False
+                                            Sustained = False
                                             Exit For
                                         End If
                                     Else
                                         ' feeder reservoirs may not go dry
-                                        Failure = False
+                                        Sustained = False
                                         Exit For
                                     End If
                                 ElseIf FlowTrans < resvolume Then
                                     ' reservoir is in the inactive pool
                                     OutflowVolume(m) = 0
                                     AvailStorage(m) = FlowTrans
-                                    LWTArea(m) = 1
+                                    DayFailed(m) = 1
                                     FailCount = FailCount + 1
                                     If FailCount > FailDays Then
                                         ' exceeded maximum number of allowed failure days
-                                        Failure = False
+                                        Sustained = False
                                         Exit For
                                     End If
                                 ElseIf PumpedToReservoir(m) < PumpX(m) Then
                                     ' withdrawal could not be met in full
                                     OutflowVolume(m) = 0
                                     AvailStorage(m) = FlowTrans
-                                    LWTArea(m) = 1
+                                    DayFailed(m) = 1
                                     FailCount = FailCount + 1
                                     If FailCount > FailDays Then
                                         ' exceeded maximum number of allowed failure days
-                                        Failure = False
+                                        Sustained = False
                                         Exit For
                                     End If
                                 Else
@@ -888,8 +886,8 @@ Partial Public Class frmSeriesAnalysis
                                     OutflowVolume(m) = 0
                                     ' storage in the reservoir
                                     AvailStorage(m) = FlowTrans
-                                    LWTArea(m) = 0
-                                    Failure = True
+                                    DayFailed(m) = 0
+                                    Sustained = True
                                 End If
                             End If
 
@@ -899,37 +897,37 @@ Partial Public Class frmSeriesAnalysis
                         ' which uses the same variable.
                         FailCount = 0
                         ' the trial safety level is sustainable - keep it
-                        If Failure = True Then
-                            LastMGoodSafety = Safety
-                            If Safety >= LastXgoodSafety Then
+                        If Sustained = True Then
+                            BestYield = TrialYield
+                            If TrialYield >= YieldTop Then
                                 Exit Do
                             End If
                         End If
                         ' otherwise lower the safety level by one step
-                        If Failure = False Then
-                            Safety = Safety - Multiplier(xxx)
-                            Safety = Math.Round(Safety, 3)
+                        If Sustained = False Then
+                            TrialYield = TrialYield - Multiplier(StepIndex)
+                            TrialYield = Math.Round(TrialYield, 3)
                         End If
                         ' A value already known to pass is never retested from below. This also
                         ' guarantees that the stepping-down loop ends.
-                        If Safety <= LastMGoodSafety Then
-                            Safety = LastMGoodSafety
-                            Failure = True
+                        If TrialYield <= BestYield Then
+                            TrialYield = BestYield
+                            Sustained = True
                         End If
 
                     Loop
 
                     ' After the first step size, a pass at or above the window top means the yield
-                    ' may be higher still. xxx drops to 1 so that Next brings it back to 2, the
+                    ' may be higher still. StepIndex drops to 1 so that Next brings it back to 2, the
                     ' window top moves up by 5 − 1 = 4, and the step below adds the same 4 to
-                    ' Safety. Example: 5 passes, so 9 is tried with step 1; if 9 passes, 13 is
+                    ' TrialYield. Example: 5 passes, so 9 is tried with step 1; if 9 passes, 13 is
                     ' tried, and so on. The −10 on the progress bar cancels the +10 that follows,
                     ' so the bar stays within this entry's share.
-                    If Failure = True Then
-                        If xxx = 2 Then
-                            If Safety >= LastXgoodSafety Then
-                                xxx = xxx - 1
-                                LastXgoodSafety = Safety + Multiplier(xxx) - Multiplier(xxx + 1)
+                    If Sustained = True Then
+                        If StepIndex = 2 Then
+                            If TrialYield >= YieldTop Then
+                                StepIndex = StepIndex - 1
+                                YieldTop = TrialYield + Multiplier(StepIndex) - Multiplier(StepIndex + 1)
                                 ProgressBar1.Value -= 10
                             End If
                         End If
@@ -946,23 +944,23 @@ Partial Public Class frmSeriesAnalysis
                         End If
                     Next
                     If surpluscount = 16071 Then
-                        LastMGoodSafety = pump_capacity(r)
+                        BestYield = pump_capacity(r)
                         Exit For
                     End If
                     ' Moves to just under the last failing value for the next, finer step.
                     ' Example: 8 failed and 7 passed at step 1, so 7 + 1 − 0.5 = 7.5 is tried with
-                    ' step 0.5. If 7.5 fails, Safety falls back to 7, and then 7 + 0.5 − 0.1 = 7.4
-                    ' is tried with step 0.1, and so on down to step 0.001. Rounding keeps Safety
+                    ' step 0.5. If 7.5 fails, TrialYield falls back to 7, and then 7 + 0.5 − 0.1 = 7.4
+                    ' is tried with step 0.1, and so on down to step 0.001. Rounding keeps TrialYield
                     ' on a three-decimal grid as the step sizes are added and subtracted.
-                    Safety = Safety + Multiplier(xxx) - Multiplier(xxx + 1)
-                    Safety = Math.Round(Safety, 3)
+                    TrialYield = TrialYield + Multiplier(StepIndex) - Multiplier(StepIndex + 1)
+                    TrialYield = Math.Round(TrialYield, 3)
                     ProgressBar1.Value += 10
 
                 Next
 
 
-                Pump_Safety(r) = LastMGoodSafety
-                Safety = LastMGoodSafety
+                ResFirmYield(r) = BestYield
+                TrialYield = BestYield
                 ' simulate the reservoir once more at its firm yield
                 For m As Integer = 0 To 16070
 
@@ -997,7 +995,7 @@ Partial Public Class frmSeriesAnalysis
                                 Dim AlphaTplus1 As Double = alpha * (m - mcount + 1)
                                 taylor = CalcTaylor(AlphaTplus1)
                                 theiswellyplus1 = 0.8105694691387022 * taylor
-                                Dim EBstep As Double = -AvgPumped(mcount) * width_of_aquifer * s_coefficient * (theiswelly - theiswellyplus1)
+                                Dim EBstep As Double = -LevelChange(mcount) * width_of_aquifer * s_coefficient * (theiswelly - theiswellyplus1)
                                 EB = EB + EBstep
                             Next mcount
 
@@ -1019,14 +1017,14 @@ Partial Public Class frmSeriesAnalysis
                     WaterInReach(m) = Streamflow(m) * LandArea(m) * 1101117.14743
 
                     ' withdrawal at the firm yield
-                    PumpX(m) = Safety * DailyPUF(m)
+                    PumpX(m) = TrialYield * DailyPUF(m)
                     If ReservoirLinwith(r) = "By Pump" Then
                         If PumpX(m) > pump_capacity(r) Then
                             PumpX(m) = pump_capacity(r)
                         End If
                     End If
                     If m > 0 Then
-                        If Month(CDate(LA(m))) < 10 And Month(CDate(LA(m))) > 5 Then
+                        If Month(CDate(SimDate(m))) < 10 And Month(CDate(SimDate(m))) > 5 Then
                             ' in months 6 - 9 when water use is higher, implement demand management scenarios
                             If AvailStorage(m - 1) - resvolume < PctStorageLevel2 * usable_capacity Then
                                 PumpX(m) = PumpX(m) - PumpX(m) * PctReduction2
@@ -1060,34 +1058,33 @@ Partial Public Class frmSeriesAnalysis
                         pp = alpha * pulse
                         taylor = CalcTaylor(pp)
                         theiswelly = 1 - 0.8105694691387022 * taylor
-                        StartElevation = Interp(volume, mindepth, numpoints, LWTVolume)
+                        StartElevation = Interp(volume, elevation, numpoints, LWTVolume)
                         If FlowTrans <= 0 Then
-                            TW = Interp(volume, mindepth, numpoints, 0)
+                            TW = Interp(volume, elevation, numpoints, 0)
                         ElseIf FlowTrans > max_reservoir_volume Then
-                            TW = Interp(volume, mindepth, numpoints, max_reservoir_volume)
+                            TW = Interp(volume, elevation, numpoints, max_reservoir_volume)
                         Else
-                            TW = Interp(volume, mindepth, numpoints, FlowTrans)
+                            TW = Interp(volume, elevation, numpoints, FlowTrans)
                         End If
                         LWTAveDepth = (TW - StartElevation) / pulse
-                        SpillVolume = 0
-                        ACRE = 0
+                        SeepageVolume = 0
+                        LastLWTQ = 0
                         TH = FlowTrans
                         i3 = 0
                         LWTQ = LWTAveDepth
-                        WaterSharePulse = 0
                         ' iterate on the lake level until the seepage and the level agree
-                        Do Until Math.Abs(LWTAveDepth - ACRE) < 0.001
+                        Do Until Math.Abs(LWTAveDepth - LastLWTQ) < 0.001
                             i3 = i3 + 1
                             If i3 < 1000 Then
                                 Dim ACPUL As Double = -LWTQ * width_of_aquifer * s_coefficient * theiswelly
-                                Dim th3 As Double = Interp(mindepth, ContactLength, numpoints, TW)
-                                SpillVolume = th3 * ACPUL * pulse * 7.481 / 1000000
+                                Dim th3 As Double = Interp(elevation, ContactLength, numpoints, TW)
+                                SeepageVolume = th3 * ACPUL * pulse * 7.481 / 1000000
 
                                 ' seepage into the lake first makes up any shortfall in withdrawals
-                                If SpillVolume > 0 Then
+                                If SeepageVolume > 0 Then
                                     If PumpedToReservoir(m) < PumpX(m) Then
-                                        If SpillVolume < PumpX(m) - PumpedToReservoir(m) Then
-                                            PumpedToReservoir(m) = PumpedToReservoir(m) + SpillVolume
+                                        If SeepageVolume < PumpX(m) - PumpedToReservoir(m) Then
+                                            PumpedToReservoir(m) = PumpedToReservoir(m) + SeepageVolume
                                             TH = FlowTrans
                                         Else
                                             Dim diff1 As Double = PumpX(m) - PumpedToReservoir(m)
@@ -1095,20 +1092,20 @@ Partial Public Class frmSeriesAnalysis
                                             TH = FlowTrans + diff1
                                         End If
                                     Else
-                                        TH = FlowTrans + SpillVolume
+                                        TH = FlowTrans + SeepageVolume
                                     End If
                                 Else
-                                    TH = FlowTrans + SpillVolume
+                                    TH = FlowTrans + SeepageVolume
                                 End If
 
                                 If TH < 0 Then
-                                    TW = Interp(volume, mindepth, numpoints, 0)
+                                    TW = Interp(volume, elevation, numpoints, 0)
                                 ElseIf TH > max_reservoir_volume Then
-                                    TW = Interp(volume, mindepth, numpoints, max_reservoir_volume)
+                                    TW = Interp(volume, elevation, numpoints, max_reservoir_volume)
                                 Else
-                                    TW = Interp(volume, mindepth, numpoints, TH)
+                                    TW = Interp(volume, elevation, numpoints, TH)
                                 End If
-                                ACRE = LWTQ
+                                LastLWTQ = LWTQ
                                 LWTAveDepth = (TW - StartElevation) / pulse
                                 LWTQ = LWTAveDepth
                             Else
@@ -1117,43 +1114,43 @@ Partial Public Class frmSeriesAnalysis
                             End If
                         Loop
 
-                        SeepageTotal(m) = SpillVolume
+                        SeepageTotal(m) = SeepageVolume
                         If TH > max_reservoir_volume Then
                             ' reservoir is full
                             ' volume above the spillway
                             OutflowVolume(m) = TH - max_reservoir_volume
                             ' volume in the reservoir
                             AvailStorage(m) = max_reservoir_volume
-                            LWTArea(m) = 0
+                            DayFailed(m) = 0
                         ElseIf TH <= 0 Then
                             ' reservoir is empty
                             OutflowVolume(m) = 0
                             AvailStorage(m) = 0
-                            LWTArea(m) = 1
+                            DayFailed(m) = 1
 
                         ElseIf TH <= resvolume Then
                             ' reservoir is in the inactive pool
                             OutflowVolume(m) = 0
                             AvailStorage(m) = TH
-                            LWTArea(m) = 1
+                            DayFailed(m) = 1
 
                         ElseIf PumpedToReservoir(m) < PumpX(m) Then
                             ' withdrawal could not be met in full
                             OutflowVolume(m) = 0
                             AvailStorage(m) = TH
-                            LWTArea(m) = 1
+                            DayFailed(m) = 1
 
                         Else
                             ' reservoir is in the water supply pool
                             OutflowVolume(m) = 0
                             AvailStorage(m) = TH
-                            LWTArea(m) = 0
+                            DayFailed(m) = 0
 
                         End If
 
                         ' change in lake level during the day
-                        LakeElevation(m) = Interp(volume, mindepth, numpoints, AvailStorage(m))
-                        AvgPumped(m) = LakeElevation(m) - Interp(volume, mindepth, numpoints, LWTVolume)
+                        LakeElevation(m) = Interp(volume, elevation, numpoints, AvailStorage(m))
+                        LevelChange(m) = LakeElevation(m) - Interp(volume, elevation, numpoints, LWTVolume)
 
                     Else
                         If FlowTrans > max_reservoir_volume Then
@@ -1162,30 +1159,30 @@ Partial Public Class frmSeriesAnalysis
                             OutflowVolume(m) = FlowTrans - max_reservoir_volume
                             ' volume in the reservoir
                             AvailStorage(m) = max_reservoir_volume
-                            LWTArea(m) = 0
+                            DayFailed(m) = 0
                         ElseIf FlowTrans <= 0 Then
                             ' reservoir is empty
                             OutflowVolume(m) = 0
                             AvailStorage(m) = 0
-                            LWTArea(m) = 1
+                            DayFailed(m) = 1
 
                         ElseIf FlowTrans <= resvolume Then
                             ' reservoir is in the inactive pool
                             OutflowVolume(m) = 0
                             AvailStorage(m) = FlowTrans
-                            LWTArea(m) = 1
+                            DayFailed(m) = 1
                         ElseIf PumpedToReservoir(m) < PumpX(m) Then
                             ' withdrawal could not be met in full
                             OutflowVolume(m) = 0
                             AvailStorage(m) = FlowTrans
-                            LWTArea(m) = 1
+                            DayFailed(m) = 1
 
                         Else
                             ' reservoir is in the water supply pool
                             OutflowVolume(m) = 0
                             ' storage in the reservoir
                             AvailStorage(m) = FlowTrans
-                            LWTArea(m) = 0
+                            DayFailed(m) = 0
 
                         End If
                     End If
@@ -1215,11 +1212,7 @@ Partial Public Class frmSeriesAnalysis
                 If r = ressys Then
                     ' finished with system calculations - write failure statistics
                     If FailDays > 0 Then
-                        Dim TimeStats() As Double = New Double(3) {}
-                        TimeStats = failstats(PumpX, PumpedToReservoir)
-                        Dim numfailperiods As Integer = CInt(TimeStats(1))
-                        Dim avgfaildur As Double = TimeStats(2)
-                        Dim avgfailmag As Double = TimeStats(3)
+                        Dim TimeStats() As Double = failstats(PumpX, PumpedToReservoir)
                         txtFailPer.Text = Math.Round(TimeStats(1), 2)
                         txtFailDur.Text = Math.Round(TimeStats(2), 2)
                         txtFailMag.Text = Math.Round(TimeStats(3), 2)
@@ -1248,7 +1241,7 @@ Partial Public Class frmSeriesAnalysis
                         sf.DefaultExt = "txt"
                         sf.Title = "Save Daily Time Series Data File"
                         Dim savefilename As String
-                        Dim savename As String
+                        Dim lineText As String
                         Using sf
                             Dim result As DialogResult = sf.ShowDialog()
                             If result = Windows.Forms.DialogResult.Cancel Then
@@ -1265,29 +1258,29 @@ Partial Public Class frmSeriesAnalysis
                             Using outputfile As IO.StreamWriter = IO.File.CreateText(savefilename)
 
                                 ' write header line of output file
-                                savename = "Date"
+                                lineText = "Date"
 
                                 For s As Integer = 1 To ressys
                                     ' Three columns per entry, then one yield column. This order
                                     ' must match the data rows written below.
-                                    savename = savename & ", Available storage for " & ResNames(s) & " (Mgal), Controlled releases from " & ResNames(s) & "(Mgal), Uncontrolled Spill from " & ResNames(s) & "(Mgal)"
+                                    lineText = lineText & ", Available storage for " & ResNames(s) & " (Mgal), Controlled releases from " & ResNames(s) & "(Mgal), Uncontrolled Spill from " & ResNames(s) & "(Mgal)"
                                 Next
-                                savename = savename & ", System yield (Mgal)"
-                                outputfile.WriteLine(savename)
+                                lineText = lineText & ", System yield (Mgal)"
+                                outputfile.WriteLine(lineText)
 
 
                                 ' write the results
                                 For m As Integer = 0 To 16070
 
-                                    savename = LA(m)
+                                    lineText = SimDate(m)
 
                                     For n As Integer = 1 To ressys
-                                        savename = savename & ", " & SimAvailStorage(n, m) & "," & SimDrainage(n, m) & "," & SimFloodStorage(n, m)
+                                        lineText = lineText & ", " & SimAvailStorage(n, m) & "," & SimDrainage(n, m) & "," & SimFloodStorage(n, m)
                                         If n = ressys Then
-                                            savename = savename & "," & PumpedToReservoir(m)
+                                            lineText = lineText & "," & PumpedToReservoir(m)
                                         End If
                                     Next
-                                    outputfile.WriteLine(savename)
+                                    outputfile.WriteLine(lineText)
 
                                 Next
                             End Using
@@ -1305,13 +1298,12 @@ Partial Public Class frmSeriesAnalysis
 
             ' The system yield is the last entry's yield, which already includes drainage from all
             ' upstream entries.
-            FirmYieldEstimate = Pump_Safety(ressys)
+            FirmYieldEstimate = ResFirmYield(ressys)
             txtSysFY.Text = Math.Round(FirmYieldEstimate, 2)
             Application.DoEvents()
 
             ' write summary output file if this option was selected
-            Dim SummarySim As Boolean = chkSummary.Checked
-            If SummarySim = False Then
+            If chkSummary.Checked = False Then
                 Exit Sub
             End If
 
