@@ -20,7 +20,7 @@ Public Class frmAddNewResPUF
 
     End Sub
 
-    Private Sub TextBox1_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtPUF1.TextChanged
+    Private Sub txtPUF1_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtPUF1.TextChanged
 
     End Sub
 

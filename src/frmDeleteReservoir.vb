@@ -7,7 +7,7 @@ Public Class frmDeleteReservoir
 
     End Sub
 
-    Private Sub fmDeleteReservoir_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmDeleteReservoir_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' This fill feeds both the combo box and the supplier ID binding.
         Me.TblMainReservoirTableTableAdapter.Fill(Me.FY3DataDataSet.tblMainReservoirTable)
         ' Under Mono the filled list shows its first reservoir without selecting it, so the list
@@ -21,7 +21,7 @@ Public Class frmDeleteReservoir
 
     End Sub
 
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDelete.Click
+    Private Sub btnDelete_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDelete.Click
         ' SelectedValue is the Reservoir_ID; with no selection it converts to 0.
         Dim selectedResID As Integer = Me.cboResName.SelectedValue
         ' txtSupplierID is bound to the SupplierID of the reservoir selected in the combo box. It is

@@ -1,10 +1,9 @@
 Public Class frmNewRes
 
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAddRes.Click
+    Private Sub btnAddRes_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAddRes.Click
         'retrieve main reservoir table information, with resulting datatable and data row
         'first validate data is present in all required fields
         Dim pResName As String
-        Dim pSupplierName As String
         Dim pNewSupplierName As String
         Dim atble As DataTable
         Dim row As FY3DataDataSet.tblMainReservoirTableRow
@@ -108,7 +107,6 @@ Public Class frmNewRes
         pResName = txtResName.Text
         TblMainReservoirTableTableAdapter.Fill(Me.FY3DataDataSet.tblMainReservoirTable)
         atble = FY3DataDataSet.tblMainReservoirTable
-        Dim oitem As String
         For Each item In atble.Rows
             ' Every stored reservoir is loaded and compared with the entered name.
             If item.item("ReservoirName") = pResName Then
@@ -127,7 +125,6 @@ Public Class frmNewRes
             atble = FY3DataDataSet.tblPublicWaterSuppliers
             For Each item In atble.Rows
                 If item.item("PublicWaterSupplierName") = pNewSupplierName Then
-                    oitem = item.Item("PublicWaterSupplierName").ToString
                     MsgBox("The public water supplier name you have entered is already in the database.  Please enter a new public water supplier name or select one from the drop down list")
                     Exit Sub
                 End If
@@ -233,7 +230,7 @@ Public Class frmNewRes
 
     End Function
 
-    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAddBathy.Click
+    Private Sub btnAddBathy_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAddBathy.Click
         'reads in bathymetry table.  Assumes header information is provided
         'Open file
         Dim dlg As New OpenFileDialog()
@@ -364,7 +361,7 @@ done:
 
     End Sub
 
-    Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btncontinue.Click
+    Private Sub btncontinue_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btncontinue.Click
         ' All data is already stored by this point, so closing only leaves the form.
         frmSelectAnalysis.Show()
         Me.Close()
@@ -536,7 +533,7 @@ done:
         ToolStripStatusLabel1.Text = "Ready"
     End Sub
 
-    Private Sub Button1_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPUF.Click
+    Private Sub btnPUF_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPUF.Click
         Dim pid As Integer
         ' The reservoir key is passed as text to the peak usage form. This form stays disabled
         ' while that form is open.
@@ -570,7 +567,7 @@ done:
 
     End Sub
 
-    Private Sub Button1_Click_2(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         'user wants to cancel process
         Dim pResID As Integer
         ' btnAddRes is disabled only after the reservoir row was saved, and pResID is read from

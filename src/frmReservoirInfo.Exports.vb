@@ -4,7 +4,6 @@ Partial Public Class frmReservoirInfo
 
     Private Sub btnExportClimate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnExportClimate.Click
         Dim resID As Integer
-        Dim DRID As Integer
         ' The text converts implicitly to Integer, so a non-numeric ID throws here before any
         ' query runs.
         resID = txtResID.Text
@@ -146,7 +145,7 @@ Partial Public Class frmReservoirInfo
 
     End Sub
 
-    Private Sub CheckBox2_CheckedChanged_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkSummary.CheckedChanged
+    Private Sub chkSummary_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkSummary.CheckedChanged
 
     End Sub
 

@@ -5,7 +5,7 @@ Public Class frmSelectAnalysis
     ''' Removes suppliers that no reservoir references, then reservoirs whose supplier is gone.
     ''' DeleteQuery deletes straight in the database.
     ''' </summary>
-    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmSelectAnalysis_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.TblPublicWaterSuppliersTableAdapter.Fill(Me.FY3DataDataSet.tblPublicWaterSuppliers)
 
         Dim tbl As DataTable = Me.FY3DataDataSet.tblPublicWaterSuppliers

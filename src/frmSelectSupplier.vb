@@ -45,7 +45,6 @@ Public Class frmSelectSupplier
         End If
 
         Me.TblPublicWaterSuppliersTableAdapter.Fill(Me.FY3DataDataSet.tblPublicWaterSuppliers)
-        Dim selectedSupplierTable As DataTable = Me.FY3DataDataSet.tblPublicWaterSuppliers
         ' The list holds plain name strings rather than bound rows, so the supplier ID is looked
         ' up again by name.
         Dim SupID As Integer = TblPublicWaterSuppliersTableAdapter.ScalarQuerySupplierID(selectedSupplier)

@@ -1,7 +1,7 @@
 Partial Public Class frmSeriesAnalysis
     Inherits System.Windows.Forms.Form
 
-    Public Sub btnEditWU_Click(sender As System.Object, e As System.EventArgs) Handles btnEditPUF.Click
+    Public Sub btnEditPUF_Click(sender As System.Object, e As System.EventArgs) Handles btnEditPUF.Click
         ' txtResCount must hold an integer, or Convert.ToInt32 throws.
         Dim NumRes As Integer = Convert.ToInt32(txtResCount.Text)
         Dim PUFDone As Boolean
@@ -183,7 +183,6 @@ Start:
                 frmSystemPUFs.Controls.Add(txtNewPumpPUF11)
                 frmSystemPUFs.Controls.Add(txtNewPumpPUF12)
 
-Fillin3:
             Next
             ' The flag is set to "Yes" before the dialog opens. Later clicks therefore take the
             ' comparison branch instead of adding columns again.
@@ -215,7 +214,7 @@ Fillin3:
             If PUFDone = True Then frmSystemPUFs.ShowDialog()
             If PUFDone = False Then
                 txtPUFchanged.Text = "No"
-                btnEditWU_Click(sender, e)
+                btnEditPUF_Click(sender, e)
             End If
         End If
     End Sub
@@ -291,7 +290,7 @@ Fillin3:
     ''' This removes the last reservoir's row of controls and moves the buttons below it up by 122
     ''' px.
     ''' </summary>
-    Private Sub Button1_Click_1(sender As System.Object, e As System.EventArgs) Handles btnRemove.Click
+    Private Sub btnRemove_Click(sender As System.Object, e As System.EventArgs) Handles btnRemove.Click
         Dim CurrentResCount As Integer = Convert.ToInt32(txtResCount.Text)
         Dim FormHeight As Integer = Me.Size.Height
         ' The form height shrinks only when more than two reservoirs exist. The buttons move up on

@@ -7,7 +7,7 @@ Partial Public Class frmSeriesAnalysis
     ''' <summary>
     ''' This sub gets the required release from each reservoir. It then determines if changes have been made to the reservoirs, and prompts the user to respecify the required releases if this is the case
     ''' </summary>
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnReleases.Click
+    Private Sub btnReleases_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnReleases.Click
         ' This stays False unless txtReleasesChanged reads exactly "Yes", so any other text builds
         ' the grid again.
         Dim changed As Boolean
@@ -44,7 +44,6 @@ Partial Public Class frmSeriesAnalysis
 
             'Next set the label in the data entry form
             Dim lastSize As System.Drawing.Size
-            Dim lastLocation As System.Drawing.Point
             Dim l As System.Windows.Forms.Label
 
             frmSystemReleases.lblRes1.Text = resNames(1)
@@ -184,7 +183,7 @@ Partial Public Class frmSeriesAnalysis
             Else
                 'The closed grid is built again for the reservoirs now entered
                 txtReleasesChanged.Text = "No"
-                Button1_Click(sender, e)
+                btnReleases_Click(sender, e)
             End If
         End If
     End Sub

@@ -14,7 +14,7 @@ Partial Public Class frmSeriesAnalysis
         Me.Close()
     End Sub
 
-    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClear.Click
+    Private Sub btnClear_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClear.Click
         'Clears values on form; resets to initial conditions
         'Variables used to move buttons
         Dim resNum As Integer = Convert.ToInt32(Me.txtResCount.Text) 'number of reservoirs entered

@@ -2,15 +2,13 @@ Public Class frmSingleAnalysis
 
     Private Sub frmSingleAnalysis_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.TblPublicWaterSuppliersTableAdapter.Fill(Me.FY3DataDataSet.tblPublicWaterSuppliers)
-        Dim tblHSP As Data.DataTable = Me.FY3DataDataSet.tblPublicWaterSuppliers
-        Dim rowHSP As Data.DataRow
-        Dim iHSP As Integer = 0
+        Dim tblPWS As Data.DataTable = Me.FY3DataDataSet.tblPublicWaterSuppliers
+        Dim rowPWS As Data.DataRow
         Dim strSup As String
 
-        For Each rowHSP In tblHSP.Rows
-            strSup = CType(rowHSP.Item("PublicWaterSupplierName"), String)
+        For Each rowPWS In tblPWS.Rows
+            strSup = CType(rowPWS.Item("PublicWaterSupplierName"), String)
             cboSupplier.Items.Add(strSup)
-            iHSP = iHSP + 1
         Next
 
     End Sub
@@ -65,9 +63,9 @@ Public Class frmSingleAnalysis
     End Function
 
     Private Sub cboSupplier_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboSupplier.SelectedIndexChanged
-        Dim strSuntil As String = cboSupplier.Text
+        Dim strSupplier As String = cboSupplier.Text
         ' Supplier items are plain names with no ID, so the ID is looked up by the name shown.
-        Dim SupID As Integer = Me.TblPublicWaterSuppliersTableAdapter.ScalarQuerySupplierID(strSuntil)
+        Dim SupID As Integer = Me.TblPublicWaterSuppliersTableAdapter.ScalarQuerySupplierID(strSupplier)
         ' ClearBeforeFill is set, so the bound reservoir list then shows only this supplier's
         ' reservoirs.
         Me.TblMainReservoirTableTableAdapter.FillBySupplierID(Me.FY3DataDataSet.tblMainReservoirTable, SupID)
