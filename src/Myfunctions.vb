@@ -17,11 +17,11 @@ Module Myfunctions
         Dim diff As Double = 100
         For x As Integer = 1 To diff Step 2
             'Calculate the summation (loop) that sums up each term of the complementary error function for a given x
-            Dim intestsum As Double = (1 / x ^ 2) * Math.Exp(-(x * x * c)) 'The math namespace uses math.e
+            Dim term As Double = (1 / x ^ 2) * Math.Exp(-(x * x * c)) 'The math namespace uses math.e
             ' Only odd terms are summed. The loop ends at the first term under 1e-6, or after x =
             ' 99.
-            If intestsum < 0.000001 Then Exit For
-            b = b + intestsum
+            If term < 0.000001 Then Exit For
+            b = b + term
         Next
         Return b
     End Function
@@ -34,22 +34,22 @@ Module Myfunctions
         ' Runs are counted from index 1, so more than 1000 runs overflow these arrays.
         Dim arraycount(1000) As Integer
         Dim poparray(1000) As Double
-        Dim previousreliant As Boolean = False
-        ' Indices 0 through 16070 are read, so both arrays need at least 16071 months. Runs are
+        Dim previousfailed As Boolean = False
+        ' Indices 0 through 16070 are read, so both arrays need at least 16071 days. Runs are
         ' stored from index 1.
         For count As Integer = 0 To 16070
             If supplied(count) < demand(count) Then
-                If previousreliant = True Then
+                If previousfailed = True Then
                     arraycount(length) = arraycount(length) + 1
                     poparray(length) = poparray(length) + demand(count) - supplied(count)
                 Else
                     length += 1
                     arraycount(length) = 1
                     poparray(length) = demand(count) - supplied(count)
-                    previousreliant = True
+                    previousfailed = True
                 End If
             Else
-                previousreliant = False
+                previousfailed = False
             End If
         Next
         'calculate the frequency (count/total). each count corresponds to number of n-year months
